@@ -1,0 +1,57 @@
+Partial Class Frm_Input
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Public WithEvents ComboBox37 As IXVAVIK.MyCombobox
+    Public WithEvents ComboBox38 As IXVAVIK.MyCombobox
+    Public WithEvents ComboBox39 As IXVAVIK.MyCombobox
+    Public WithEvents ComboBox40 As IXVAVIK.MyCombobox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar8 As IXVAVIK.MyTrackBar
+    Friend WithEvents ComboBox26 As IXVAVIK.MyCombobox
+    Friend WithEvents ComboBox21 As IXVAVIK.MyCombobox
+    Friend WithEvents ComboBox16 As IXVAVIK.MyCombobox
+    Friend WithEvents ComboBox11 As IXVAVIK.MyCombobox
+    Friend WithEvents ComboBox6 As IXVAVIK.MyCombobox
+    Friend WithEvents ComboBox1 As IXVAVIK.MyCombobox
+    Friend WithEvents ComboBox31 As IXVAVIK.MyCombobox
+    Friend WithEvents ComboBox36 As IXVAVIK.MyCombobox
+    Friend WithEvents UserLevel_PL As System.Windows.Forms.Panel
+    Friend WithEvents User2_CB8 As System.Windows.Forms.CheckBox
+    Friend WithEvents User1_CB8 As System.Windows.Forms.CheckBox
+    Friend WithEvents User2_CB7 As System.Windows.Forms.CheckBox
+    Friend WithEvents User1_CB7 As System.Windows.Forms.CheckBox
+    Friend WithEvents User2_CB5 As System.Windows.Forms.CheckBox
+    Friend WithEvents User1_CB5 As System.Windows.Forms.CheckBox
+    Friend WithEvents User2_CB4 As System.Windows.Forms.CheckBox
+    Friend WithEvents User1_CB4 As System.Windows.Forms.CheckBox
+    Friend WithEvents User2_CB3 As System.Windows.Forms.CheckBox
+    Friend WithEvents User1_CB3 As System.Windows.Forms.CheckBox
+    Friend WithEvents User2_CB2 As System.Windows.Forms.CheckBox
+    Friend WithEvents User1_CB2 As System.Windows.Forms.CheckBox
+    Friend WithEvents User2_CB1 As System.Windows.Forms.CheckBox
+    Friend WithEvents User1_CB1 As System.Windows.Forms.CheckBox
+    Friend WithEvents User2_CB6 As System.Windows.Forms.CheckBox
+    Friend WithEvents User1_CB6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox41 As IXVAVIK.MyCombobox
+    Public WithEvents ComboBox42 As IXVAVIK.MyCombobox
+    Public WithEvents ComboBox43 As IXVAVIK.MyCombobox
+    Public WithEvents ComboBox44 As IXVAVIK.MyCombobox
+    Public WithEvents ComboBox45 As IXVAVIK.MyCombobox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar9 As IXVAVIK.MyTrackBar
+    Friend WithEvents User2_CB9 As System.Windows.Forms.CheckBox
+    Friend WithEvents User1_CB9 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+End Class

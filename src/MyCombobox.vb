@@ -1,0 +1,7 @@
+Public Class MyCombobox
+    Inherits System.Windows.Forms.ComboBox
+
+    Private Sub Combobox_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
+        CType(e, HandledMouseEventArgs).Handled = True
+    End Sub
+End Class
