@@ -18,6 +18,7 @@ Public Enum Variable_Type As Byte
     常量 = 1
     测量量 = 2
     配置量 = 3
+    通信量 = 4
 End Enum
 ''' <summary>
 ''' Explicit values keep each operator's number fixed even if members are reordered.
@@ -43,4 +44,15 @@ Public Enum Variable_Operator As Byte
     或 = 9
     与 = 10
     非 = 11
+    大于 = 12
+    小于 = 13
+    等于 = 14
+    同或 = 15
+End Enum
+''' <summary>
+''' Steps of IXVAVIK_Main. WorkNum is incremented on entry, so setting 写4000参数_ (8) makes the
+''' next call run step 9, the calibration write.
+''' </summary>
+Public Enum WorkNumDefine As Byte
+    写4000参数_ = 8
 End Enum

@@ -190,7 +190,7 @@ Partial Public Class FrmMain
                     Label1.Text = "PLC"
                     fr.Text = "PLC"
                     fr.AutoScroll = True
-                    fr.AutoSize = True
+                    fr.AutoSize = False
                     fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
                     fr.MdiParent = Me
                     fr.ControlBox = False
@@ -208,6 +208,15 @@ Partial Public Class FrmMain
                 FileClose(fReadNum)
             End Try
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Click on the PLC page: folds a tree panel opened by hover, as a click on any other page
+    ''' does (Label1_Click), and brings the PLC page to the front.
+    ''' </summary>
+    Private Sub FrmPLC_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Label1_Click()
+        CType(sender, Form).Activate()
     End Sub
 #End Region
 

@@ -126,7 +126,7 @@ Partial Public Class FrmMain
                 Exit Sub
         End Select
 
-        AddHandler fr.Click, AddressOf l
+        AddHandler fr.Click, AddressOf Label1_Click
         Label1.Text = TextStr
         If Tag_treeview < 1114112 Then
             Me.Text = InitValue(0) + " V" + Application.ProductVersion
@@ -136,7 +136,9 @@ Partial Public Class FrmMain
 
         fr.Text = TextStr
         fr.AutoScroll = True
-        fr.AutoSize = True
+        ' A maximized page needs no auto-size, and Mono's WinForms resizes a maximized, scrolling,
+        ' auto-sized MDI child without end (the window hangs), so AutoSize stays off.
+        fr.AutoSize = False
         fr.AutoSizeMode = Windows.Forms.AutoSizeMode.GrowAndShrink
         ' MdiParent is set before Show so the page opens inside the main window. With ControlBox
         ' off, it stays maximized there.

@@ -64,7 +64,7 @@ Partial Public Class FrmMain
                     Me.Text = Define.InitValue(0)
 
                     fr.AutoScroll = True
-                    fr.AutoSize = True
+                    fr.AutoSize = False
                     fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
                     fr.MdiParent = Me
                     fr.ControlBox = False
@@ -155,7 +155,7 @@ Partial Public Class FrmMain
                     Me.Text = Define.InitValue(0)
 
                     fr.AutoScroll = True
-                    fr.AutoSize = True
+                    fr.AutoSize = False
                     fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
                     fr.MdiParent = Me
                     fr.ControlBox = False

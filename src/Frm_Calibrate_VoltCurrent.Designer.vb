@@ -1,5 +1,181 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_Calibrate_VoltCurrent
     Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents ComboBox1 As IXVAVIK.MyCombobox
+    Friend WithEvents NumericUpDown1 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown2 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown3 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown4 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown5 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown6 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown7 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown8 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown9 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown10 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown11 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown12 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown13 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown14 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown15 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown16 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown17 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown18 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown19 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown20 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown21 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown22 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown23 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown24 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown25 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown26 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown27 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents NumericUpDown28 As IXVAVIK.MyNumericUpDown
+    Friend WithEvents Btn_Default_0 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Default_1 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Default_2 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Default_3 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Default_4 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Default_5 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Default_6 As System.Windows.Forms.Button
+    Friend WithEvents Btn_SetAll_0 As System.Windows.Forms.Button
+    Friend WithEvents Btn_SetAll_1 As System.Windows.Forms.Button
+    Friend WithEvents Btn_SetAll_2 As System.Windows.Forms.Button
+    Friend WithEvents Btn_SetAll_3 As System.Windows.Forms.Button
+    Friend WithEvents Btn_SetAll_4 As System.Windows.Forms.Button
+    Friend WithEvents Btn_SetAll_5 As System.Windows.Forms.Button
+    Friend WithEvents Btn_SetAll_6 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents Button37 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents TmrDisplay As System.Windows.Forms.Timer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  

@@ -5,7 +5,7 @@ Partial Public Class Frm_Display_Data
     '/// <summary>
     '/// 显示定时器的响应函数
     '/// </summary>
-    Private Sub TmrDisplay_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TmrDisplay_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TmrDisplay.Tick
         Dim SecondMixTab As Byte
         SecondMixTab = 0
 
@@ -266,7 +266,7 @@ Partial Public Class Frm_Display_Data
     ''' Shared handler that acts on whichever Button raised it; CType throws InvalidCastException if
     ''' sender is not a Button.
     ''' </summary>
-    Private Sub Button17_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button17_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles Button16.MouseLeave, Button17.MouseLeave, Button18.MouseLeave, Button19.MouseLeave, Button20.MouseLeave, Button21.MouseLeave, Button22.MouseLeave, Button23.MouseLeave, Button24.MouseLeave, Button25.MouseLeave, Button26.MouseLeave, Button27.MouseLeave, Button28.MouseLeave, Button29.MouseLeave, Button30.MouseLeave, Button31.MouseLeave, Button32.MouseLeave, Button33.MouseLeave
         Dim B1 As Button
         B1 = CType(sender, Button)
         B1.Cursor = Cursors.Hand
@@ -274,7 +274,7 @@ Partial Public Class Frm_Display_Data
     End Sub
     '-------------------------------------------
 
-    Private Sub ButtonNum_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ButtonNum_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click
 
         ' This local Button1 hides the form's Button1 field inside this method; the clicked
         ' control is reached only through sender.

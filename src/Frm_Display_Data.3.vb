@@ -52,7 +52,7 @@ Partial Public Class Frm_Display_Data
     ''' Sets the hover tooltip for output buttons Button1 to Button15. The text depends on the
     ''' language chosen by InitValue(1).
     ''' </summary>
-    Private Sub ButtonNum_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonNum_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseEnter, Button2.MouseEnter, Button3.MouseEnter, Button4.MouseEnter, Button5.MouseEnter, Button6.MouseEnter, Button7.MouseEnter, Button8.MouseEnter, Button9.MouseEnter, Button10.MouseEnter, Button11.MouseEnter, Button12.MouseEnter, Button13.MouseEnter, Button14.MouseEnter, Button15.MouseEnter
         Dim Button As System.Windows.Forms.Button
         ' CType throws InvalidCastException if the sender is not a Button, so only Buttons may be
         ' attached to this handler.
@@ -140,7 +140,7 @@ Partial Public Class Frm_Display_Data
     ''' Hides the tooltip as the pointer leaves. The text stays attached, so it shows again on the
     ''' next hover.
     ''' </summary>
-    Private Sub ButtonNum_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonNum_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseLeave, Button2.MouseLeave, Button3.MouseLeave, Button4.MouseLeave, Button5.MouseLeave, Button6.MouseLeave, Button7.MouseLeave, Button8.MouseLeave, Button9.MouseLeave, Button10.MouseLeave, Button11.MouseLeave, Button12.MouseLeave, Button13.MouseLeave, Button14.MouseLeave, Button15.MouseLeave
         Dim Button As System.Windows.Forms.Button
         Button = CType(sender, System.Windows.Forms.Button)
         ' The cursor is set to Hand again rather than restored, so the button keeps the hand
@@ -153,7 +153,7 @@ Partial Public Class Frm_Display_Data
     ''' even-numbered one turns it off (flag 0) and the next odd-numbered one turns it on (flag 1).
     ''' Both buttons in a pair send the same code.
     ''' </summary>
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click, Button17.Click, Button18.Click, Button19.Click, Button20.Click, Button21.Click, Button22.Click, Button23.Click, Button24.Click, Button25.Click, Button26.Click, Button27.Click, Button28.Click, Button29.Click, Button30.Click, Button31.Click, Button32.Click, Button33.Click
         Dim Button As System.Windows.Forms.Button
         Button = CType(sender, System.Windows.Forms.Button)
         Button.Cursor = Cursors.Hand

@@ -107,4 +107,41 @@ Partial Public Class Frm_Display_MC1
         TmrDisplay.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' Remote outputs 12 and 13, numbered as on Frm_Display_Data: the code is &H14 plus the button
+    ''' number, and each click asks for the opposite of the output bit BitData(39) now shows.
+    ''' </summary>
+    Private Sub ButtonNum_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button12.Click, Button13.Click
+        Dim Button As Button
+        Button = CType(sender, Button)
+        Select Case Button.Name
+            Case "Button12"
+                If BitDataN(BitData(39), 11) Then
+                    RemoteContorlFlag = 0
+                Else
+                    RemoteContorlFlag = 1
+                End If
+                ComCmd.RemoteControl = &H20
+            Case "Button13"
+                If BitDataN(BitData(39), 12) Then
+                    RemoteContorlFlag = 0
+                Else
+                    RemoteContorlFlag = 1
+                End If
+                ComCmd.RemoteControl = &H21
+        End Select
+        WorkNum = &H3
+    End Sub
+
+    Private Sub ButtonNum_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.MouseEnter, Button13.MouseEnter
+        Dim Button As System.Windows.Forms.Button
+        Button = CType(sender, System.Windows.Forms.Button)
+        Button.Cursor = Cursors.Hand
+        If InitValue(1) = 0 Then
+            ToolTip1.SetToolTip(Button, "遥控输出口 " & Mid(Button.Name, 7))
+        Else
+            ToolTip1.SetToolTip(Button, "Remote Output " & Mid(Button.Name, 7))
+        End If
+    End Sub
+
 End Class

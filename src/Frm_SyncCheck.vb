@@ -114,6 +114,98 @@ Partial Public Class Frm_SyncCheck
     Friend WithEvents CheckBox128 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox129 As System.Windows.Forms.CheckBox
 
+    Private Sub Frm_SyncCheck_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        If Define.ReadWriteFlag = 1 Then
+            ReadValue()
+        ElseIf Define.ReadWriteFlag = 2 Then
+            WriteValue()
+        End If
+        Define.ReadWriteFlag = 0
+    End Sub
+
+    Private Sub Frm_SyncCheck_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        WriteValue()
+    End Sub
+
+    Private Sub Frm_SyncCheck_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' 同步设置区 &H2000 = IndataConfig(551)，用户权限表的 Sync 段 55 与它逐字对应。
+        Start_Add = 551
+        ' 母排2-5上的16台发电机，下标 i 即 1137/1139/1141/1143 的位 i。
+        CB2 = New CheckBox() {CheckBox21, CheckBox22, CheckBox23, CheckBox24, CheckBox25, CheckBox26, CheckBox27, CheckBox28, CheckBox29, CheckBox30, CheckBox31, CheckBox32, CheckBox33, CheckBox34, CheckBox35, CheckBox36}
+        CB3 = New CheckBox() {CheckBox57, CheckBox58, CheckBox59, CheckBox60, CheckBox61, CheckBox62, CheckBox63, CheckBox64, CheckBox65, CheckBox66, CheckBox67, CheckBox68, CheckBox69, CheckBox70, CheckBox71, CheckBox72}
+        CB4 = New CheckBox() {CheckBox77, CheckBox78, CheckBox79, CheckBox80, CheckBox81, CheckBox82, CheckBox83, CheckBox84, CheckBox85, CheckBox86, CheckBox87, CheckBox88, CheckBox89, CheckBox90, CheckBox91, CheckBox92}
+        CB5 = New CheckBox() {CheckBox97, CheckBox98, CheckBox99, CheckBox100, CheckBox101, CheckBox102, CheckBox103, CheckBox104, CheckBox105, CheckBox106, CheckBox107, CheckBox108, CheckBox109, CheckBox110, CheckBox111, CheckBox112}
+        If Define.InitValue(1) = 0 Then
+            ComboBox1.Items.AddRange(ParaSet.AlarmType_C)
+        Else
+            ComboBox1.Items.AddRange(ParaSet.AlarmType_E)
+        End If
+        Linguister()
+        ReadValue()
+    End Sub
+
+    Public Sub ReadValue()
+        Dim CB1() As CheckBox = {CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5, CheckBox6, CheckBox7, CheckBox8, CheckBox9, CheckBox10, CheckBox11, CheckBox12, CheckBox13, CheckBox14, CheckBox15, CheckBox16}
+        Dim CB1ID() As CheckBox = {CheckBox41, CheckBox42, CheckBox43, CheckBox44, CheckBox45, CheckBox46, CheckBox47, CheckBox48}
+        Dim CBID() As CheckBox = {CheckBox117, CheckBox116, CheckBox115, CheckBox114, CheckBox121, CheckBox120, CheckBox119, CheckBox118, _
+                                  CheckBox125, CheckBox124, CheckBox123, CheckBox122, CheckBox129, CheckBox128, CheckBox127, CheckBox126, _
+                                  CheckBox133, CheckBox132, CheckBox131, CheckBox130, CheckBox137, CheckBox136, CheckBox135, CheckBox134, _
+                                  CheckBox141, CheckBox140, CheckBox139, CheckBox138, CheckBox145, CheckBox144, CheckBox143, CheckBox142}
+        Try
+            If FrmMain.操作权限ToolStripMenuItem.Checked Then
+                UserLevel_PL.Visible = True
+            Else
+                UserLevel_PL.Visible = False
+            End If
+            User1_CB1.Checked = Common.readLevel(1435, 55, 0)
+            User2_CB1.Checked = Common.readLevel(1574, 55, 0)
+            User1_CB2.Checked = Common.readLevel(1435, 55, 1)
+            User2_CB2.Checked = Common.readLevel(1574, 55, 1)
+            User1_CB3.Checked = Common.readLevel(1435, 55, 2)
+            User2_CB3.Checked = Common.readLevel(1574, 55, 2)
+            User1_CB4.Checked = Common.readLevel(1435, 55, 3)
+            User2_CB4.Checked = Common.readLevel(1574, 55, 3)
+            User1_CB5.Checked = Common.readLevel(1435, 55, 4)
+            User2_CB5.Checked = Common.readLevel(1574, 55, 4)
+            User1_CB6.Checked = Common.readLevel(1435, 55, 44)
+            User2_CB6.Checked = Common.readLevel(1574, 55, 44)
+            User1_CB7.Checked = Common.readLevel(1435, 55, 45)
+            User2_CB7.Checked = Common.readLevel(1574, 55, 45)
+            User1_CB8.Checked = Common.readLevel(1435, 88, 25)
+            User2_CB8.Checked = Common.readLevel(1574, 88, 25)
+            User1_CB9.Checked = Common.readLevel(1435, 88, 58)
+            User2_CB9.Checked = Common.readLevel(1574, 88, 58)
+
+            For i As Integer = 0 To 15
+                CB1(i).Checked = BitDataN(IndataConfig(1092), i)
+                CB2(i).Checked = BitDataN(IndataConfig(1137), i)
+                CB3(i).Checked = BitDataN(IndataConfig(1139), i)
+                CB4(i).Checked = BitDataN(IndataConfig(1141), i)
+                CB5(i).Checked = BitDataN(IndataConfig(1143), i)
+            Next
+            For i As Integer = 0 To 7
+                CB1ID(i).Checked = BitDataN(IndataConfig(1125), i)
+                ' 母排2-5的 SG/SC/BG 编号在 1138、1140、1142、1144 的低8位。
+                CBID(i).Checked = BitDataN(IndataConfig(1138), i)
+                CBID(8 + i).Checked = BitDataN(IndataConfig(1140), i)
+                CBID(16 + i).Checked = BitDataN(IndataConfig(1142), i)
+                CBID(24 + i).Checked = BitDataN(IndataConfig(1144), i)
+            Next
+
+            MyControl1.CTrackValue = IndataConfig(Start_Add + 0)
+            MyControl2.CTrackValue = IndataConfig(Start_Add + 1)
+            MyControl3.CTrackValue = IndataConfig(Start_Add + 2)
+            MyControl4.CTrackValue = IndataConfig(Start_Add + 3)
+            MyControl5.CTrackValue = IndataConfig(Start_Add + 4)
+            MyControl6.CTrackValue = IndataConfig(Start_Add + 44)
+            ComboBox1.SelectedIndex = IndataConfig(Start_Add + 45)
+            MyControl7.CTrackValue = IndataConfig(1135)
+            CheckBox113.Checked = IndataConfig(1136) <> 0
+        Catch ex As Exception
+            MsgBox(Me.Text & "   " & Common.Info(ParaSet.info_Text.读取配置数据错误))
+        End Try
+    End Sub
+
     Private Sub WriteValue()
         Dim Check_Value As UShort
         ' Any exception lands in the empty Catch. Values already stored stay, the remaining

@@ -225,7 +225,7 @@ Partial Public Class Frm_XB
         Timer1.Enabled = True
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim i As Integer
         Try
             If (ComData_Err Or Com_Err) Then

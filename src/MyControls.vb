@@ -1,28 +1,22 @@
+''' <summary>
+''' TrackBar that ignores the mouse wheel, like MyCombobox, so scrolling a page cannot change a
+''' setting by accident. (Mono passes a plain MouseEventArgs, which cannot be marked handled.)
+''' </summary>
 Public Class MyTrackBar
     Inherits System.Windows.Forms.TrackBar
+
+    Private Sub TrackBar_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+    End Sub
 End Class
 
+''' <summary>
+''' NumericUpDown that ignores the mouse wheel, like MyCombobox.
+''' </summary>
 Public Class MyNumericUpDown
     Inherits System.Windows.Forms.NumericUpDown
-End Class
 
-Public Class MyControl
-    Inherits System.Windows.Forms.UserControl
-    Public Enum CVType
-        正常显示
-        显示时间
-    End Enum
-    Public Event myTrackBar1_ValueChange(ByVal sender As Object, ByVal e As EventArgs)
-End Class
-
-Public Class EditConfig_
-    Inherits System.Windows.Forms.UserControl
-    Public Enum CVType
-        正常显示
-    End Enum
-    Public Event CValueChange(ByVal sender As Object, ByVal e As EventArgs)
-End Class
-
-Public Class PLC_Variable
-    Inherits System.Windows.Forms.UserControl
+    Private Sub NumericUpDown_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
+        If TypeOf e Is HandledMouseEventArgs Then CType(e, HandledMouseEventArgs).Handled = True
+    End Sub
 End Class

@@ -20,6 +20,7 @@ Module TALDAVEX6MainF
         ReDim JZSJData(48)
         ReDim GetName(5132)
         ReDim InitConfig(5132)
+        ReDim InData(5132)
         '初始化值
         ReadInitValue()
         '读取文字
@@ -1128,7 +1129,7 @@ Module TALDAVEX6MainF
                                 For r = 0 To 900
                                     RealTimeData(r) = InData(r)
                                 Next
-                                If Not ReadWriteData(ModAddr, &H3, &H9000, 33, 0) Then
+                                If Not ReadWriteData(ModAddr, &H3, &H9000, 49, 0) Then
                                     WorkNum = 0
                                     Exit Sub
                                 End If

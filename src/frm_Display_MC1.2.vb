@@ -5,7 +5,7 @@ Partial Public Class Frm_Display_MC1
     ''' Names from the previous pass, laid out like CurActionStr. Each list is compared against this
     ''' to decide whether it is rebuilt.
     ''' </summary>
-    Public ActionStr(,) As String
+    Public ActionStr(7, 50) As String
     Friend WithEvents TmrDisplay As System.Windows.Forms.Timer
 
     ''' <summary>

@@ -1,0 +1,109 @@
+Public Class ConfigPagesTests
+
+    Private Shared Sub ResetData()
+        ReDim IndataConfig(5132)
+        ReDim ModConfig(5132)
+        ReDim BitData(535)
+        ReDim RealTimeData(900)
+        ReDim JZSJData(48)
+        ReDim Config_string_define_CN(145)
+        ReDim Config_string_define_US(145)
+        InitValue(1) = "0"
+        OperatePower = 0
+    End Sub
+
+    Private Shared Function Find(ByVal f As Form, ByVal name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    <Fact>
+    Public Sub ModulePage_ShowsAndStoresItsSettings()
+        ResetData()
+        IndataConfig(264 + 2) = 1   ' language
+        IndataConfig(264 + 12) = 37 ' DIN16-2 delay
+        IndataConfig(1128) = 1      ' safety level alarm
+        Using f As New Frm_Module
+            f.Show()
+            Assert.Equal(1, CType(Find(f, "ComboBox3"), ComboBox).SelectedIndex)
+            Assert.Equal(37L, CType(Find(f, "MyControl1"), MyControl).CTrackValue)
+            Assert.True(CType(Find(f, "CheckBox9"), CheckBox).Checked)
+
+            CType(Find(f, "CheckBox10"), CheckBox).Checked = True
+            CType(Find(f, "MyControl4"), MyControl).CTrackValue = 55
+            CType(Find(f, "TextBox5"), TextBox).Text = "S1"
+            f.Close()
+        End Using
+        Assert.Equal(1US, IndataConfig(1129))
+        Assert.Equal(55US, IndataConfig(264 + 9))
+        Assert.Equal(CUShort(AscW("1") * 256 + AscW("S")), IndataConfig(1200))
+    End Sub
+
+    <Fact>
+    Public Sub InputPage_ReadsAndWritesTheModuleItWasOpenedFor()
+        ResetData()
+        Input_Frm_Num = 29                    ' DIN16-1 inputs 9-16: 691 + 5 per input
+        IndataConfig(691 + 5 * 2 + 1) = 1     ' input 11 active type
+        IndataConfig(691 + 4) = 35            ' input 9 delay 3.5 s
+        Config_string_define_CN(10 + 8) = "Pump"
+        Using f As New Frm_Input
+            f.Show()
+            Assert.Equal(1, CType(Find(f, "ComboBox8"), ComboBox).SelectedIndex)
+            Assert.Equal(35, CType(Find(f, "TrackBar1"), TrackBar).Value)
+            Assert.Equal("3.5s", Find(f, "Label19").Text)
+            Assert.Equal("Pump", Find(f, "ComboBox1").Text)
+            Assert.False(Find(f, "GroupBox9").Visible)
+
+            CType(Find(f, "TrackBar2"), TrackBar).Value = 50
+            Find(f, "ComboBox6").Text = "Fan"
+            f.Close()
+        End Using
+        Assert.Equal(50US, IndataConfig(691 + 5 * 2 + 4))
+        Assert.Equal("Fan", Config_string_define_CN(10 + 10))
+        Assert.Equal(0US, IndataConfig(311 + 5))  ' the hidden ninth port writes nothing
+    End Sub
+
+    <Fact>
+    Public Sub SyncCheckPage_ShowsAndStoresTheBusGroups()
+        ResetData()
+        RealTimeData(109) = 67
+        IndataConfig(1137) = &H5      ' bus 2: gens 0 and 2
+        IndataConfig(551 + 45) = 2    ' fail to sync action
+        Using f As New Frm_SyncCheck
+            f.Show()
+            Assert.True(CType(Find(f, "CheckBox21"), CheckBox).Checked)
+            Assert.False(CType(Find(f, "CheckBox22"), CheckBox).Checked)
+            Assert.True(CType(Find(f, "CheckBox23"), CheckBox).Checked)
+            Assert.Equal(2, CType(Find(f, "ComboBox1"), ComboBox).SelectedIndex)
+
+            CType(Find(f, "CheckBox98"), CheckBox).Checked = True  ' bus 5, gen 1
+            f.Close()
+        End Using
+        Assert.Equal(&H2US, IndataConfig(1143))
+        Assert.Equal(&H5US, IndataConfig(1137))
+    End Sub
+
+    <Fact>
+    Public Sub CalibratePage_ChannelButtonQueuesItsRegister()
+        ResetData()
+        ComCmd.WriteJZData = 0
+        WorkNum = 2
+        JZSJData(5) = 200
+        Using f As New Frm_Calibrate_VoltCurrent
+            f.Show()
+            Dim limit As Date = Date.Now.AddSeconds(5)
+            Do While Find(f, "Label12").Text <> "200" And Date.Now < limit
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.Equal("200", Find(f, "Label12").Text)
+            CType(Find(f, "NumericUpDown6"), NumericUpDown).Value = 220
+            CType(Find(f, "Button6"), Button).PerformClick()
+            Assert.Equal(CUInt(&H9005), ComCmd.WriteJZData)
+            Assert.Equal(1100US, JZDataBuf(0))
+            Assert.Equal(CByte(8), WorkNum)
+        End Using
+        ComCmd.WriteJZData = 0
+        WorkNum = 0
+    End Sub
+
+End Class
