@@ -1,5 +1,3 @@
-' The test project reaches the program's modules (Friend by default) through this.
-<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("IXVAVIK.Tests")>
 ''' <summary>
 ''' Routines shared by the pages: message texts, the per-user permission bits, number conversions,
 ''' the packed configuration strings and the language switch. As a Module in the root namespace its

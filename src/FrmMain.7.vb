@@ -10,6 +10,9 @@ Partial Public Class FrmMain
         If InitValue(1) = 0 Then
             ' The tree is cleared on every call, so earlier selection and expansion are lost and
             ' the caller must set them again.
+            ' Unselecting first keeps the clear from selecting other nodes on the way (Mono's
+            ' TreeView does, and AfterSelect then reads nodes already removed).
+            TreeView1.SelectedNode = Nothing
             TreeView1.Nodes.Clear()
             TreeView1.BeginUpdate()
             '添加根节点
@@ -143,6 +146,7 @@ Partial Public Class FrmMain
             End If
 
         ElseIf InitValue(1) = 1 Then
+            TreeView1.SelectedNode = Nothing
             TreeView1.Nodes.Clear()
             TreeView1.Nodes.Add("Edit Config")
             With TreeView1.Nodes(0).Nodes
@@ -387,6 +391,7 @@ Partial Public Class FrmMain
     ''' and ChildIndex is 1, so Nodes(2) must be touched only under that same test.
     ''' </summary>
     Public Sub TreeLanguage_TALDAVEX6BTB()
+        TreeView1.SelectedNode = Nothing
         TreeView1.Nodes.Clear()
         TreeView1.BeginUpdate()
         If InitValue(1) = 0 Then
@@ -445,6 +450,7 @@ Partial Public Class FrmMain
     ''' Builds exactly the same tree and tags as TreeLanguage_TALDAVEX6BTB.
     ''' </summary>
     Public Sub TreeLanguage_TALDAVEX6EDG()
+        TreeView1.SelectedNode = Nothing
         TreeView1.Nodes.Clear()
         TreeView1.BeginUpdate()
         If InitValue(1) = 0 Then

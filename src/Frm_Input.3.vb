@@ -154,6 +154,7 @@ Partial Class Frm_Input
                 Range_CB(k).SelectedIndex = IndataConfig(PortAddr(k) + 2)
                 Act_CB(k).SelectedIndex = IndataConfig(PortAddr(k) + 3)
                 Delay_TB(k).Value = IndataConfig(PortAddr(k) + 4)
+                TrackBarNum_Scroll(Delay_TB(k), Nothing)
 
                 ' 空字符串显示灰色的“输入显示内容”，WriteValue 把它当作空串写回。
                 str = Config_string_define_CN(StrSlot(StrIndex(k)))
@@ -228,6 +229,12 @@ Partial Class Frm_Input
             Label43.Text = "Delay"
             Label44.Text = "Time"
             _Frame2_16.Text = "Digital Inputs"
+            For Each lab As Label In New Label() {Label1, Label25, Label2, Label4, Label6, Label8, Label10, Label30, Label34}
+                lab.Text = "Edge Trigger"
+            Next
+            For Each lab As Label In New Label() {Label18, Label26, Label20, Label21, Label22, Label23, Label24, Label31, Label35}
+                lab.Text = "Filter Time"
+            Next
             For Each cb As CheckBox In New CheckBox() {User1_CB1, User1_CB2, User1_CB3, User1_CB4, User1_CB5, User1_CB6, User1_CB7, User1_CB8, User1_CB9}
                 cb.Text = "Operator"
             Next

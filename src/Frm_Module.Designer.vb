@@ -392,8 +392,8 @@ Partial Class Frm_Module
         Me.MyControl7.CNTScale = CType(1, Long)
         Me.MyControl7.CName = "模块地址"
         Me.MyControl7.CNumIncrement = 1
-        Me.MyControl7.CNumMax = 1
-        Me.MyControl7.CNumMin = 254
+        Me.MyControl7.CNumMax = 254
+        Me.MyControl7.CNumMin = 1
         Me.MyControl7.CNumPoint = 0
         Me.MyControl7.CRange = "(1-254)"
         Me.MyControl7.CUnit = ""
@@ -947,8 +947,8 @@ Partial Class Frm_Module
         Me.MyControl4.CNTScale = CType(10, Long)
         Me.MyControl4.CName = "延时"
         Me.MyControl4.CNumIncrement = 0.1
-        Me.MyControl4.CNumMax = 1
-        Me.MyControl4.CNumMin = 999.9
+        Me.MyControl4.CNumMax = 999.9
+        Me.MyControl4.CNumMin = 1
         Me.MyControl4.CNumPoint = 1
         Me.MyControl4.CRange = "(1.0-999.9)s"
         Me.MyControl4.CUnit = "s"
@@ -1017,8 +1017,8 @@ Partial Class Frm_Module
         Me.MyControl1.CNTScale = CType(10, Long)
         Me.MyControl1.CName = "延时"
         Me.MyControl1.CNumIncrement = 0.1
-        Me.MyControl1.CNumMax = 1
-        Me.MyControl1.CNumMin = 999.9
+        Me.MyControl1.CNumMax = 999.9
+        Me.MyControl1.CNumMin = 1
         Me.MyControl1.CNumPoint = 1
         Me.MyControl1.CRange = "(1.0-999.9)s"
         Me.MyControl1.CUnit = "s"
@@ -1087,8 +1087,8 @@ Partial Class Frm_Module
         Me.MyControl2.CNTScale = CType(10, Long)
         Me.MyControl2.CName = "延时"
         Me.MyControl2.CNumIncrement = 0.1
-        Me.MyControl2.CNumMax = 1
-        Me.MyControl2.CNumMin = 999.9
+        Me.MyControl2.CNumMax = 999.9
+        Me.MyControl2.CNumMin = 1
         Me.MyControl2.CNumPoint = 1
         Me.MyControl2.CRange = "(1.0-999.9)s"
         Me.MyControl2.CUnit = "s"
@@ -1157,8 +1157,8 @@ Partial Class Frm_Module
         Me.MyControl3.CNTScale = CType(10, Long)
         Me.MyControl3.CName = "延时"
         Me.MyControl3.CNumIncrement = 0.1
-        Me.MyControl3.CNumMax = 1
-        Me.MyControl3.CNumMin = 999.9
+        Me.MyControl3.CNumMax = 999.9
+        Me.MyControl3.CNumMin = 1
         Me.MyControl3.CNumPoint = 1
         Me.MyControl3.CRange = "(1.0-999.9)s"
         Me.MyControl3.CUnit = "s"
@@ -1227,8 +1227,8 @@ Partial Class Frm_Module
         Me.MyControl5.CNTScale = CType(10, Long)
         Me.MyControl5.CName = "延时"
         Me.MyControl5.CNumIncrement = 0.1
-        Me.MyControl5.CNumMax = 1
-        Me.MyControl5.CNumMin = 999.9
+        Me.MyControl5.CNumMax = 999.9
+        Me.MyControl5.CNumMin = 1
         Me.MyControl5.CNumPoint = 1
         Me.MyControl5.CRange = "(1.0-999.9)s"
         Me.MyControl5.CUnit = "s"
@@ -1297,8 +1297,8 @@ Partial Class Frm_Module
         Me.MyControl6.CNTScale = CType(10, Long)
         Me.MyControl6.CName = "延时"
         Me.MyControl6.CNumIncrement = 0.1
-        Me.MyControl6.CNumMax = 1
-        Me.MyControl6.CNumMin = 999.9
+        Me.MyControl6.CNumMax = 999.9
+        Me.MyControl6.CNumMin = 1
         Me.MyControl6.CNumPoint = 1
         Me.MyControl6.CRange = "(1.0-999.9)s"
         Me.MyControl6.CUnit = "s"
@@ -1360,8 +1360,8 @@ Partial Class Frm_Module
         Me.MyControl8.CNTScale = CType(10, Long)
         Me.MyControl8.CName = "延时"
         Me.MyControl8.CNumIncrement = 0.1
-        Me.MyControl8.CNumMax = 1
-        Me.MyControl8.CNumMin = 999.9
+        Me.MyControl8.CNumMax = 999.9
+        Me.MyControl8.CNumMin = 1
         Me.MyControl8.CNumPoint = 1
         Me.MyControl8.CRange = "(1.0-999.9)s"
         Me.MyControl8.CUnit = "s"
@@ -1385,7 +1385,7 @@ Partial Class Frm_Module
         Me.Panel28.Controls.Add(Me.TextBox8)
         Me.Panel28.Location = New System.Drawing.Point(10, 1451)
         Me.Panel28.Name = "Panel28"
-        Me.Panel28.Size = New System.Drawing.Size(760, 96)
+        Me.Panel28.Size = New System.Drawing.Size(760, 66)
         Me.Panel28.TabIndex = 3
         '
         'Label31

@@ -46,6 +46,7 @@ Public Class Print_label
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(360, 300)
         Me.TextBox1.TabIndex = 0
+        Me.TextBox1.TabStop = False
         '
         'Button1
         '

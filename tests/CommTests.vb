@@ -1,5 +1,6 @@
 ' Talking to the controller (issue 5). These run against the controller stand-in on the pty pair
 ' that stubs/controller.sh starts: the program's end is /dev/ttyUSB90 (MONO_CONFIG from the script).
+<Collection("Define globals")>
 Public Class CommTests
     Private Const Port As String = "/dev/ttyUSB90"
 
@@ -49,6 +50,8 @@ Public Class CommTests
         For w As Integer = 2 To 9
             Assert.True(ReadWriteData(ModAddr, 6, StringAddr + w, &H2020, 0))
         Next
+        ' Checked first because a failed read would stop at ReadConfig's message box.
+        Assert.True(ReadModConfig())
         Assert.True(ReadConfig())
         Assert.Equal(321US, ModConfig(IXVAVIK_PY8 + 5))
         Assert.Equal(99US, ModConfig(IXVAVIK_PY14_1 + 3))
@@ -69,7 +72,11 @@ Public Class CommTests
         Assert.True(ReadWriteData(ModAddr, 6, UserLevel2Addr, 0, 0))
         IndataConfig(IXVAVIK_PY15 + 1) = 11   ' user 1's table: level 2 may not write it
         IndataConfig(IXVAVIK_PY16) = 22       ' user 2's password: level 2 may
-        Assert.True(WriteConfig())
+        Try
+            Assert.True(WriteConfig())
+        Finally
+            OperatePower = 0
+        End Try
         Assert.True(ReadWriteData(ModAddr, 3, BusAddr, 1, 0))
         Assert.Equal(7US, InData(0))
         Assert.True(ReadWriteData(ModAddr, 3, UserLevel1Addr + 1, 1, 0))

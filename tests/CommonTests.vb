@@ -1,7 +1,6 @@
 ''' <summary>
 ''' Permission bits and the packed configuration strings (Module Common).
 ''' </summary>
-<Collection("Define globals")>
 Public Class CommonTests
     <Fact>
     Public Sub WriteLevelSetsOnlyItsBitsAndReadLevelReadsThemBack()

@@ -1,3 +1,4 @@
+<Collection("Define globals")>
 Public Class ConfigPagesTests
 
     Private Shared Sub ResetData()

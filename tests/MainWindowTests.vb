@@ -20,18 +20,17 @@ Public Class MainWindowTests
     End Function
 
     ''' <summary>
-    ''' Answers the next modal dialogs in order: "Cancel" clicks the cancel button; any other answer
-    ''' is typed into the dialog's text box or file name box (if it has one) and the accept button
-    ''' is clicked.
+    ''' Answers the modal dialogs opened while the returned timer lives, in order: "Cancel" clicks the
+    ''' cancel button; any other answer is typed into the dialog's text box or file name box (if it
+    ''' has one) and the accept button is clicked. Dispose it when the action is done.
     ''' </summary>
-    Private Shared Sub Answer(ByVal ParamArray answers() As String)
+    Private Shared Function Answer(ByVal ParamArray answers() As String) As Timer
         Dim pending As New Queue(Of String)(answers)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
-                               If d Is Nothing Then Exit Sub
+                               If d Is Nothing OrElse pending.Count = 0 Then Exit Sub
                                Dim a As String = pending.Dequeue()
-                               If pending.Count = 0 Then t.Stop()
                                If a = "Cancel" Then
                                    d.CancelButton.PerformClick()
                                    Exit Sub
@@ -42,6 +41,18 @@ Public Class MainWindowTests
                                d.AcceptButton.PerformClick()
                            End Sub
         t.Start()
+        Return t
+    End Function
+
+    ''' <summary>
+    ''' Lets the window run (TmrMain polls the controller) until done() holds, at most 30 s.
+    ''' </summary>
+    Private Shared Sub Pump(ByVal done As Func(Of Boolean))
+        Dim limit As Date = Now.AddSeconds(30)
+        Do Until done() OrElse Now > limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop
     End Sub
 
     <Fact>
@@ -74,8 +85,10 @@ Public Class MainWindowTests
 
         IndataConfig(0) = 0 : IndataConfig(267) = 0 : IndataConfig(2212) = 0
         Config_string_define_CN(0) = "" : Config_string_define_US(145) = ""
-        Answer(file)
-        f.OpenToolStripButton.PerformClick()
+        ' The second answer closes the error message, should the file not load.
+        Using Answer(file, "")
+            f.OpenToolStripButton.PerformClick()
+        End Using
         OperatePower = level
         IO.File.Delete(file)
 
@@ -93,5 +106,38 @@ Public Class MainWindowTests
         f.简体中文ToolStripMenuItem.PerformClick()
         Assert.Equal({"文件(&F)", "写入配置(&W)", "模块配置"}, {f.FileMenu.Text, f.写入配置WToolStripMenuItem.Text, f.TreeView1.Nodes(0).Text})
         Assert.Equal("0", CStr(InitValue(1)))
+    End Sub
+
+    ''' <summary>
+    ''' Runs against the controller stand-in (stubs/controller.sh, the program's end /dev/ttyUSB90).
+    ''' User 1, whose table in the controller leaves word 0 unticked, writes a change to it: the
+    ''' write runs but leaves the word alone; the engineer's write of the same change goes through.
+    ''' </summary>
+    <Fact>
+    Public Sub WriteIsRefusedWhereTheOperatorsTableForbids()
+        Dim f As FrmMain = MainWindow()
+        ComCmd.RModeConfig = True
+        f.ToolStripButton7.PerformClick()
+        f.ToolStripSplitButton1.SelectedItem = "/dev/ttyUSB90"
+        Pump(Function() Not ComCmd.RModeConfig)
+        Dim old As UShort = ModConfig(0)
+        ModConfig.CopyTo(IndataConfig, 0)
+        IndataConfig(0) = old + 1US
+        ModConfig(1435 + 1) = ModConfig(1435 + 1) And &HFFFEUS
+        Dim level As Integer = OperatePower
+        Try
+            For Each power As Integer In {1, 4}
+                OperatePower = power
+                ' FrmWarning is confirmed, then the closing message is acknowledged.
+                Using Answer("", "", "")
+                    f.ToolStripButton8.PerformClick()
+                    Pump(Function() Not ComCmd.WConfig)
+                End Using
+                Assert.Equal(If(power = 1, old, old + 1US), ModConfig(0))
+            Next
+        Finally
+            OperatePower = level
+            ReadWriteData(ModAddr, 6, BusAddr, old, 0)
+        End Try
     End Sub
 End Class

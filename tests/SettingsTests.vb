@@ -2,7 +2,6 @@ Imports System.Linq
 ''' <summary>
 ''' The settings file (ReadInitValue / Common.SaveConfig) and the defaults of a new configuration.
 ''' </summary>
-<Collection("Define globals")>
 Public Class SettingsTests
     <Fact>
     Public Sub SavedPortAndBaudAreReadBack()

@@ -1,0 +1,83 @@
+''' <summary>
+''' The log page and the PLC cells (issue 11). The log tests run against the controller stand-in on
+''' the pty pair that stubs/controller.sh starts (the program's end is /dev/ttyUSB90).
+''' </summary>
+<Collection("Define globals")>
+Public Class PagesTests
+    Public Sub New()
+        ReDim IndataConfig(5132)
+        ReDim ModConfig(5132)
+        ReDim InData(5132)
+        ReDim RealTimeData(900)
+        ComCmd = New Cmd
+        ModAddr = 1
+        InitValue(1) = "0"
+        InitValue(2) = "/dev/ttyUSB90"
+        InitValue(3) = "9600"
+        AlarmName()
+        OpenCom()
+    End Sub
+
+    Private Shared ReadOnly Property Page As Frm_Display_Event
+        Get
+            Return Global.IXVAVIK.My.MyProject.Forms.Frm_Display_Event
+        End Get
+    End Property
+
+    ''' <summary>Two alarm records, slot 0 older than slot 1; ReadAlarmlog shows the newest first.</summary>
+    Private Shared Sub PutAlarmLog()
+        Dim words() As Integer = {2, 0, &H100, &H1A0C, &HF09, &H1E00, 0, &H100, &H1A0C, &HF0A, &H1E00, 0}
+        For i As Integer = 0 To words.Length - 1
+            Assert.True(ReadWriteData(ModAddr, 6, &HA000 + i, words(i), 0))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ReadAlarmlog_ShowsTheRecordsNewestFirst()
+        PutAlarmLog()
+        Assert.True(ReadAlarmlog())
+        Dim g As DataGridView = Page.DataGridView1
+        Assert.Equal(2, g.Rows.Count)
+        Assert.Equal("2026-12-15", g.Rows(0).Cells(3).Value)
+        Assert.Equal("10:30:00", g.Rows(0).Cells(4).Value)
+        Assert.Equal("09:30:00", g.Rows(1).Cells(4).Value)
+        Assert.NotEqual("", g.Rows(0).Cells(1).Value)
+    End Sub
+
+    <Fact>
+    Public Sub ClearButton_EmptiesTheGridAndTheControllerLog()
+        PutAlarmLog()
+        Assert.True(ReadAlarmlog())
+        OperatePower = 1
+        Page.Show()
+        Page.Button2.PerformClick()
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   If d.Modal Then t.Stop() : d.Close() : Exit For
+                               Next
+                           End Sub
+        t.Start()
+        IXVAVIK_Main()
+        Assert.Equal(0, Page.DataGridView1.Rows.Count)
+        Assert.True(ReadWriteData(ModAddr, 3, &HA000, 2, 0))
+        Assert.Equal({0US, 0US}, {InData(0), InData(1)})
+    End Sub
+
+    <Fact>
+    Public Sub VariableDialogOK_WritesTheChoiceIntoTheCurrentCell()
+        Dim cell As New PLC_Variable
+        PLC_Variable.CurrentVar = cell
+        Dim f As New Frm_Variable
+        f.Show()
+        f.CboName.SelectedIndex = 2
+        f.ComboBox2.SelectedIndex = Variable_Type.变量
+        f.ComboBox1.SelectedIndex = 0
+        f.ComboBox3.SelectedIndex = Variable_Operator.非
+        Dim op As String = f.ComboBox3.Text
+        f.Btn_OK.PerformClick()
+        Assert.Equal(2, CInt(cell.VarIndex))
+        Assert.Equal(Variable_Operator.非, cell.VarOperate)
+        Assert.Equal("X3 = " & op & "(X1)", cell.Label2.Text)
+    End Sub
+End Class
