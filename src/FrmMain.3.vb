@@ -491,21 +491,21 @@ Partial Public Class FrmMain
             Case "模块配置", "Edit Config"
                 TreeView1.Nodes(0).Expand()
                 TreeView1.Nodes(1).Collapse()
-                ' For IXVAVIK-BTB the third group is collapsed or expanded only when PNodeIndex = 2
-                ' and ChildIndex = 1.
-                If (PNodeIndex = 2 And ChildIndex = 1) Or (Define.InitValue(0) <> "IXVAVIK-BTB") Then
+                ' For IXVAVIK-BTB and -EDG (the reduced trees) the third group is collapsed or
+                ' expanded only when PNodeIndex = 2 and ChildIndex = 1.
+                If (PNodeIndex = 2 And ChildIndex = 1) Or (Define.InitValue(0) = "IXVAVIK") Then
                     TreeView1.Nodes(2).Collapse()
                 End If
             Case "模块监控", "Module Monitoring"
                 TreeView1.Nodes(0).Collapse()
                 TreeView1.Nodes(1).Expand()
-                If (PNodeIndex = 2 And ChildIndex = 1) Or (Define.InitValue(0) <> "IXVAVIK-BTB") Then
+                If (PNodeIndex = 2 And ChildIndex = 1) Or (Define.InitValue(0) = "IXVAVIK") Then
                     TreeView1.Nodes(2).Collapse()
                 End If
             Case "模块校准", "Module Adjust"
                 TreeView1.Nodes(0).Collapse()
                 TreeView1.Nodes(1).Collapse()
-                If (PNodeIndex = 2 And ChildIndex = 1) Or (Define.InitValue(0) <> "IXVAVIK-BTB") Then
+                If (PNodeIndex = 2 And ChildIndex = 1) Or (Define.InitValue(0) = "IXVAVIK") Then
                     TreeView1.Nodes(2).Expand()
                 End If
         End Select

@@ -181,7 +181,7 @@ Partial Public Class FrmMain
                     ChildIndex = 0
                     PNodeIndex = 0
                     TreeView1.SelectedNode = TreeView1.Nodes(1)
-                ElseIf TreeView1.Nodes(2).Nodes.Count > 0 And InitValue(0) = "IXVAVIK-BTB" Then
+                ElseIf TreeView1.Nodes(2).Nodes.Count > 0 And InitValue(0) <> "IXVAVIK" Then
                     TreeView1.Nodes(2).Nodes(0).Remove()
                     ChildIndex = 0
                     PNodeIndex = 0
@@ -194,7 +194,7 @@ Partial Public Class FrmMain
                         TreeView1.Nodes(2).Nodes.Add("Data Adjust")
                     End If
 
-                    If InitValue(0) = "IXVAVIK-BTB" Then
+                    If InitValue(0) <> "IXVAVIK" Then
                         TreeView1.Nodes(2).Tag = 1183744
                         TreeView1.Nodes(2).Nodes(0).Tag = 1183744
                         TreeView1.SelectedNode = TreeView1.Nodes(2).Nodes(0)

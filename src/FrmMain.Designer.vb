@@ -369,7 +369,7 @@ Partial Public Class FrmMain
         '
         Me.ToolStripSplitButton1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ToolStripSplitButton1.Name = "ToolStripSplitButton1"
-        Me.ToolStripSplitButton1.Size = New System.Drawing.Size(80, 25)
+        Me.ToolStripSplitButton1.Size = New System.Drawing.Size(110, 25)
         '
         'ToolStripButton7
         '

@@ -67,7 +67,7 @@ Partial Class FrmWarning
         Me.MinimizeBox = False
         Me.Name = "FrmWarning"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
 
     End Sub

@@ -67,7 +67,7 @@ Partial Class Frm_About
         Me.MinimizeBox = False
         Me.Name = "Frm_About"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
 
     End Sub

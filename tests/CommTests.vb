@@ -2,9 +2,15 @@
 ' that stubs/controller.sh starts: the program's end is /dev/ttyUSB90 (MONO_CONFIG from the script).
 <Collection("Define globals")>
 Public Class CommTests
+    Implements IDisposable
     Private Const Port As String = "/dev/ttyUSB90"
+    Private ReadOnly Polling As Boolean
 
     Public Sub New()
+        ' The main window's poll (TmrMain), if another test left it running, would talk to the
+        ' controller in between; it is held while these run.
+        Polling = Global.IXVAVIK.My.MyProject.Forms.FrmMain.TmrMain.Enabled
+        Global.IXVAVIK.My.MyProject.Forms.FrmMain.TmrMain.Enabled = False
         ReDim IndataConfig(5132)
         ReDim ModConfig(5132)
         ReDim InitConfig(5132)
@@ -16,6 +22,10 @@ Public Class CommTests
         InitValue(2) = Port
         InitValue(3) = "9600"
         OpenCom()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Global.IXVAVIK.My.MyProject.Forms.FrmMain.TmrMain.Enabled = Polling
     End Sub
 
     <Fact>
