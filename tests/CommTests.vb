@@ -5,6 +5,7 @@ Public Class CommTests
     Implements IDisposable
     Private Const Port As String = "/dev/ttyUSB90"
     Private ReadOnly Polling As Boolean
+    Private ReadOnly Written As New List(Of Integer)
 
     Public Sub New()
         ' The main window's poll (TmrMain), if another test left it running, would talk to the
@@ -24,14 +25,23 @@ Public Class CommTests
         OpenCom()
     End Sub
 
+    ''' <summary>Writes a controller register (function 6); Dispose sets it back to 0.</summary>
+    Private Sub Store(ByVal Reg As Integer, ByVal Value As UShort)
+        Written.Add(Reg)
+        Assert.True(ReadWriteData(ModAddr, 6, Reg, Value, 0))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Reg As Integer In Written
+            ReadWriteData(ModAddr, 6, Reg, 0, 0)
+        Next
         Global.IXVAVIK.My.MyProject.Forms.FrmMain.TmrMain.Enabled = Polling
     End Sub
 
     <Fact>
     Public Sub ReadWriteData_WritesRegistersAndReadsThemBackInChunks()
-        Assert.True(ReadWriteData(ModAddr, 6, &H9000, 1234, 0))
-        Assert.True(ReadWriteData(ModAddr, 6, &H9000 + 130, 4321, 0))
+        Store(&H9000, 1234)
+        Store(&H9000 + 130, 4321)
         ' 200 registers is more than one reply carries (the stand-in refuses more than 125).
         Assert.True(ReadWriteData(ModAddr, 3, &H9000, 200, 0))
         Assert.Equal(1234US, InData(0))
@@ -52,13 +62,13 @@ Public Class CommTests
     Public Sub ReadConfig_FillsModConfigAndStringsAtFlatIndexes()
         RealTimeData(109) = 62
         RealTimeData(41) = 72
-        Assert.True(ReadWriteData(ModAddr, 6, SyncAddr + 5, 321, 0))
-        Assert.True(ReadWriteData(ModAddr, 6, IXVAVIK_Config_Electric + 3, 99, 0))
+        Store(SyncAddr + 5, 321)
+        Store(IXVAVIK_Config_Electric + 3, 99)
         ' CN string 0 = "GEN1", two characters a word, low byte first, space padded.
-        Assert.True(ReadWriteData(ModAddr, 6, StringAddr, &H4547, 0))
-        Assert.True(ReadWriteData(ModAddr, 6, StringAddr + 1, &H314E, 0))
+        Store(StringAddr, &H4547)
+        Store(StringAddr + 1, &H314E)
         For w As Integer = 2 To 9
-            Assert.True(ReadWriteData(ModAddr, 6, StringAddr + w, &H2020, 0))
+            Store(StringAddr + w, &H2020)
         Next
         ' Checked first because a failed read would stop at ReadConfig's message box.
         Assert.True(ReadModConfig())
@@ -77,9 +87,9 @@ Public Class CommTests
         CancelFlag = 1
         ' &H1000 differs from the (equal) copies of index 0, so it shows whether an unchanged word
         ' is sent.
-        Assert.True(ReadWriteData(ModAddr, 6, BusAddr, 7, 0))
-        Assert.True(ReadWriteData(ModAddr, 6, UserLevel1Addr + 1, 0, 0))
-        Assert.True(ReadWriteData(ModAddr, 6, UserLevel2Addr, 0, 0))
+        Store(BusAddr, 7)
+        Store(UserLevel1Addr + 1, 0)
+        Store(UserLevel2Addr, 0)
         IndataConfig(IXVAVIK_PY15 + 1) = 11   ' user 1's table: level 2 may not write it
         IndataConfig(IXVAVIK_PY16) = 22       ' user 2's password: level 2 may
         Try
