@@ -145,10 +145,11 @@ Module ParaSet
 
     ''' <summary>
     ''' Input function (word +0 of an input block). 0 and 1 may repeat on several inputs
-    ''' (Frm_Input.JC_ITEM), and 1 is the input with its own display text.
+    ''' (Frm_Input.JC_ITEM), and 1 is the input with its own display text. The new configuration
+    ''' puts &amp;H31 (49) at word 326, so the list runs to 49.
     ''' </summary>
-    Public Input_C() As String = {"不使用", "用户自定义"}
-    Public Input_E() As String = {"Not Used", "User Defined"}
+    Public Input_C() As String = Numbered("输入功能", 50, "不使用", "用户自定义")
+    Public Input_E() As String = Numbered("Input Function ", 50, "Not Used", "User Defined")
     Public Input_50_C() As String = Input_C
     Public Input_50_E() As String = Input_E
     ''' <summary>Input and output active type, valued as Enum_NodePolarity.</summary>
@@ -159,10 +160,11 @@ Module ParaSet
 
     ''' <summary>
     ''' Output function (word +1 of an output block). From version 50 on, &amp;H50 is the output
-    ''' switched from the PC (Frm_Display_Data shows its off/on buttons).
+    ''' switched from the PC (Frm_Display_Data shows its off/on buttons). The new configuration
+    ''' puts 3, 4 and 8 at words 512, 516 and 536, so the older list runs to 8.
     ''' </summary>
-    Public Output_C() As String = {"不使用"}
-    Public Output_E() As String = {"Not Used"}
+    Public Output_C() As String = Numbered("输出功能", 9, "不使用")
+    Public Output_E() As String = Numbered("Output Function ", 9, "Not Used")
     Public Output_50_C() As String = OutputList("不使用", "输出功能", "遥控输出")
     Public Output_50_E() As String = OutputList("Not Used", "Output Function ", "Remote Control Output")
 
@@ -206,19 +208,18 @@ Module ParaSet
     Public Str_Instrument_E() As Object = Def_XY_HGM9420N_Str_RE
     Public Str_CommRT() As String = {"CommRT0"}
 
-    ''' <summary>Texts name &amp; 0 … name &amp; (count - 1).</summary>
-    Private Function Numbered(ByVal name As String, ByVal count As Integer) As String()
+    ''' <summary>Texts name &amp; 0 … name &amp; (count - 1); the first ones replaced by first().</summary>
+    Private Function Numbered(ByVal name As String, ByVal count As Integer, ByVal ParamArray first() As String) As String()
         Dim s(count - 1) As String
         For i As Integer = 0 To count - 1
-            s(i) = name & i
+            s(i) = If(i < first.Length, first(i), name & i)
         Next
         Return s
     End Function
 
     ''' <summary>81 output functions: 0 unused, &amp;H50 remote control, the rest numbered.</summary>
     Private Function OutputList(ByVal unused As String, ByVal name As String, ByVal remote As String) As String()
-        Dim s() As String = Numbered(name, &H51)
-        s(0) = unused
+        Dim s() As String = Numbered(name, &H51, unused)
         s(&H50) = remote
         Return s
     End Function
