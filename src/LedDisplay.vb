@@ -3,29 +3,24 @@
 ''' status word is set (BitDataN) and the unlit (*_Ulight) image when it is clear.
 ''' </summary>
 Module LedDisplay
+    ' Loaded once: each My.Resources read makes a new bitmap, and the pages call these every tick.
+    Private ReadOnly GreenLit As Image = My.Resources.Green_light
+    Private ReadOnly GreenUnlit As Image = My.Resources.Green_Ulight
+    Private ReadOnly RedLit As Image = My.Resources.Red_light
+    Private ReadOnly RedUnlit As Image = My.Resources.Red_Ulight
+    Private ReadOnly YellowLit As Image = My.Resources.Yellow_light
+    Private ReadOnly YellowUnlit As Image = My.Resources.Yellow_Ulight
 
     Public Sub LedDisplayN_Green(ByVal pb As PictureBox, ByVal word As UShort, ByVal bit As Integer)
-        If BitDataN(word, bit) Then
-            pb.Image = My.Resources.Green_light
-        Else
-            pb.Image = My.Resources.Green_Ulight
-        End If
+        pb.Image = If(BitDataN(word, bit), GreenLit, GreenUnlit)
     End Sub
 
     Public Sub LedDisplayN_Red(ByVal pb As PictureBox, ByVal word As UShort, ByVal bit As Integer)
-        If BitDataN(word, bit) Then
-            pb.Image = My.Resources.Red_light
-        Else
-            pb.Image = My.Resources.Red_Ulight
-        End If
+        pb.Image = If(BitDataN(word, bit), RedLit, RedUnlit)
     End Sub
 
     Public Sub LedDisplayN_Yellow(ByVal pb As PictureBox, ByVal word As UShort, ByVal bit As Integer)
-        If BitDataN(word, bit) Then
-            pb.Image = My.Resources.Yellow_light
-        Else
-            pb.Image = My.Resources.Yellow_Ulight
-        End If
+        pb.Image = If(BitDataN(word, bit), YellowLit, YellowUnlit)
     End Sub
 
     ''' <summary>
@@ -34,11 +29,7 @@ Module LedDisplay
     ''' </summary>
     Public Sub LedDisplayN_Green_L(ByVal btn As Button, ByVal word As UShort, ByVal bit As Integer)
         btn.Enabled = True
-        If BitDataN(word, bit) Then
-            btn.Image = My.Resources.Green_light
-        Else
-            btn.Image = My.Resources.Green_Ulight
-        End If
+        btn.Image = If(BitDataN(word, bit), GreenLit, GreenUnlit)
     End Sub
 
     ''' <summary>Digital input: the green lamp lit for a closed input, unlit for an open one.</summary>
