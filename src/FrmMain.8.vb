@@ -240,6 +240,7 @@ Partial Public Class FrmMain
                     ' This Select tests i - 1, so each listed number is one below the register it
                     ' formats: case 224 handles i = 225. It also sees i after the first Select may
                     ' have moved it, e.g. i = 316 is jumped to 325 and then matches case 324.
+                    Try
                     Select Case i - 1
                         Case 1, 4, 8, 12, 16, 20, 24, 28, 32, 36, 40, 44, 48, 52, 56, 128, 131, 135, 139, 143, 147, 151, 155, 159, 163, 167, 171, 175, 179, 183, 191, 195, 199, 203, 207, 211, 215, 219, 223, 227, 231, 235, 239, 249, 252, 255, 271, 272, 273, 274, 275, 276, 632, 633
                             If InitValue(1) = 0 Then
@@ -261,9 +262,7 @@ Partial Public Class FrmMain
                             End If
                         Case 224
                             If InitValue(1) = 0 Then
-                                ' Lookup tables are indexed by the raw register value; an index
-                                ' outside a table throws and lands in the catch, which closes the
-                                ' file and shows the print error without opening the preview.
+                                ' Lookup tables are indexed by the raw register value.
                                 TEMP = GetName(i) & "=" & Language_C(IndataConfig(i))
                             Else
                                 TEMP = GetName(i) & "=" & Language_E(IndataConfig(i))
@@ -378,6 +377,10 @@ Partial Public Class FrmMain
                             ' 2306, 2313 and 2320 this replaces the string text set above.
                             TEMP = GetName(i) & "=" & Format(IndataConfig(i) / 100, "0.00")
                     End Select
+                    Catch ex As IndexOutOfRangeException
+                        ' These lists follow an older register layout, so a text word or another
+                        ' field's value can fall outside the table: it keeps the number set above.
+                    End Try
                     TempString(j) = TEMP
                 Next
             End If

@@ -140,4 +140,32 @@ Public Class MainWindowTests
             ReadWriteData(ModAddr, 6, BusAddr, old, 0)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Needs a printer (.ci/run adds a CUPS PDF queue). Page Setup is confirmed; the preview that
+    ''' follows is closed. A blank text word (&amp;H2020) falls in one of the print's lookups.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintWritesTheListingAndOpensThePreview()
+        Dim f As FrmMain = MainWindow()
+        f.TALDAVEX6DGMenuItem.PerformClick()
+        IndataConfig(0) = 4000 : IndataConfig(325) = &H2020
+        Dim preview As Form = Nothing
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                                   If TypeOf d Is PrintPreviewDialog Then
+                                       preview = d
+                                       d.Close()
+                                   ElseIf d IsNot Nothing Then
+                                       d.AcceptButton.PerformClick()
+                                   End If
+                               End Sub
+            t.Start()
+            f.打印PToolStripMenuItem.PerformClick()
+        End Using
+        Assert.NotNull(preview)
+        Dim lines() As String = IO.File.ReadAllLines(Application.StartupPath & "\PrintConfigTemp.hgm")
+        Assert.Equal({"控制器型号=IXVAVIK", "额定电压(V)=4000"}, lines.Take(2).ToArray())
+    End Sub
 End Class
