@@ -26,7 +26,11 @@ Public Class FormResourcesTests
             End If
             Try
                 host.Show()
-                Application.DoEvents()
+                ' Some pages fill their lists from a 1 ms timer after Load, as a user sees them.
+                Dim shown As Date = Now
+                Do
+                    Application.DoEvents()
+                Loop Until Now > shown.AddMilliseconds(300)
                 AssertLaidOut(name, page)
             Finally
                 host.Close()
