@@ -124,7 +124,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     ''' <summary>
-    ''' 通道 n（0-32）：数值框 NUD(n)、读数标签 ReadLabel(n)，校准系数写入寄存器 &H9000 + n。
+    ''' Channel n (0-32): number box NUD(n), reading label ReadLabel(n); its calibration factor is written to register &H9000 + n.
     ''' </summary>
     Private Function NUD() As MyNumericUpDown()
         Return New MyNumericUpDown() {NumericUpDown1, NumericUpDown2, NumericUpDown3, NumericUpDown4, NumericUpDown5, NumericUpDown6, NumericUpDown7, NumericUpDown8, NumericUpDown9, NumericUpDown10, NumericUpDown11, NumericUpDown12, NumericUpDown13, NumericUpDown14, NumericUpDown15, NumericUpDown16, NumericUpDown17, NumericUpDown18, NumericUpDown19, NumericUpDown20, NumericUpDown21, NumericUpDown22, NumericUpDown23, NumericUpDown24, NumericUpDown25, NumericUpDown26, NumericUpDown27, NumericUpDown28, NumericUpDown29, NumericUpDown30, NumericUpDown31, NumericUpDown35, NumericUpDown34}
@@ -180,7 +180,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     ''' <summary>
-    ''' 新系数 = 参考值 × 10^小数位 × 原系数 / 读数，与 Btn_SetAll_5 相同。
+    ''' New factor = reference value × 10^decimal places × old factor / reading, as Btn_SetAll_5 does.
     ''' </summary>
     Private Function Factor(ByVal n As Integer) As UShort
         Dim box As MyNumericUpDown = NUD()(n)
@@ -196,7 +196,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
     End Sub
 
     ''' <summary>
-    ''' 组 0-4 各 6、6、6、6、4 个通道，组 5 为通道 28-30。每个通道写自己的地址（JZAddrBuf）。
+    ''' Groups 0-4 hold 6, 6, 6, 6 and 4 channels, group 5 channels 28-30. Each channel writes its own address (JZAddrBuf).
     ''' </summary>
     Private Sub QueueGroup(ByVal group As Integer, ByVal toDefault As Boolean)
         Dim first() As Integer = {0, 6, 12, 18, 24, 28}

@@ -1,9 +1,9 @@
 ' STAND-IN for the generator controller, the device IXVAVIK talks to over Modbus RTU. It is not the
 ' device and holds none of its logic: a Modbus RTU slave on a serial port with a store of 65536
 ' holding registers and 65536 coils, all 0 unless preloaded. It answers function 3 (read holding
-' registers, at most 125), 6 (write single register), 5 (force single coil, 0 or &HFF00) and
-' 1 (read coils) from that store: what is written is kept and read back. Any other function gets
-' exception 1. It answers every slave address but 0.
+' registers, at most 125), 6 (write single register) and 5 (force single coil, 0 or &HFF00) from
+' that store: what is written is kept and read back. Any other function gets exception 1. It
+' answers every slave address but 0.
 ' Usage: mono Controller.exe PORT [BAUD] [FILE]
 '   FILE holds "register=value" lines (decimal, &H.. or 0x..; ' or # starts a comment) that preload
 '   the registers, e.g. alarm and event log records at &HA000 / &HB000.
@@ -68,17 +68,6 @@ Module Controller
                 For i As Integer = 0 To Value - 1
                     R.Add(Words(Addr + i) >> 8)
                     R.Add(Words(Addr + i) And &HFF)
-                Next
-            Case 1
-                If Value < 1 Or Value > 2000 Then Return Exception(Frame, 3)
-                If Addr + Value > 65536 Then Return Exception(Frame, 2)
-                R.Add((Value + 7) \ 8)
-                For i As Integer = 0 To Value - 1 Step 8
-                    Dim B As Integer = 0
-                    For j As Integer = 0 To Math.Min(7, Value - 1 - i)
-                        If Coils(Addr + i + j) Then B = B Or (1 << j)
-                    Next
-                    R.Add(B)
                 Next
             Case 5
                 If Value <> 0 And Value <> &HFF00 Then Return Exception(Frame, 3)
