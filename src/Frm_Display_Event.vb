@@ -49,8 +49,10 @@ Public Class Frm_Display_Event
     End Sub
 
     ' Step 7 reads a log and step 8 clears one; WorkNum is incremented on entry, so 6 and 7 start them.
+    ' The grid is emptied first: for a count of 0 the read returns without refilling it.
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button3.Click
         ComCmd.ReadAlarmOrEventLog = (sender Is Button1)
+        If sender Is Button1 Then DataGridView1.Rows.Clear() Else DataGridView2.Rows.Clear()
         ComCmd.ReadEventLog = True
         WorkNum = 6
     End Sub

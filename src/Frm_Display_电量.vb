@@ -26,9 +26,9 @@ Partial Public Class Frm_Display_电量
         Lbl_LN1.Text = RealTimeData(23)
         Lbl_LN2.Text = RealTimeData(24)
         Lbl_LN3.Text = RealTimeData(25)
-        Lbl_I1.Text = RealTimeData(42) / 10
-        Lbl_I2.Text = RealTimeData(43) / 10
-        Lbl_I3.Text = RealTimeData(44) / 10
+        Lbl_I1.Text = Format(RealTimeData(42) / 10, "####0.0")
+        Lbl_I2.Text = Format(RealTimeData(43) / 10, "####0.0")
+        Lbl_I3.Text = Format(RealTimeData(44) / 10, "####0.0")
         Lbl_F1.Text = Format(RealTimeData(29) / 100, "##0.00")
         '--有功 无功 视在功率 (每相两字, 总量在后)
         Lbl_P1.Text = PowerText(50)

@@ -32,10 +32,11 @@ Module PLC_Define
     Public Config_string As PLC_Config_String
 
     ''' <summary>
-    ''' Called after the settings are read and after each language switch. The PLC alarms are
-    ''' named by AlarmName from the function strings, and no file holds other PLC alarm texts, so
-    ''' there is nothing to rebuild here; Config_string is left as the user set it.
+    ''' Called after the settings are read and after each language switch: rebuilds the alarm
+    ''' texts (GetActionName) in the language InitValue(1) holds. At start the names are not yet
+    ''' converted, so AlarmName runs again once they are.
     ''' </summary>
     Public Sub InitPLCAlarmStr()
+        AlarmName()
     End Sub
 End Module

@@ -103,8 +103,10 @@ Public Class MainWindowTests
         f.英文ToolStripMenuItem.PerformClick()
         Assert.Equal({"&File", "&Write Config", "Edit Config"}, {f.FileMenu.Text, f.写入配置WToolStripMenuItem.Text, f.TreeView1.Nodes(0).Text})
         Assert.True(f.英文EnglishToolStripMenuItem.Checked)
+        Assert.Equal("Common Alarm", GetActionName(0))
         f.简体中文ToolStripMenuItem.PerformClick()
         Assert.Equal({"文件(&F)", "写入配置(&W)", "模块配置"}, {f.FileMenu.Text, f.写入配置WToolStripMenuItem.Text, f.TreeView1.Nodes(0).Text})
+        Assert.Equal("公共报警", GetActionName(0))
         Assert.Equal("0", CStr(InitValue(1)))
     End Sub
 

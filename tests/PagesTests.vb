@@ -45,6 +45,24 @@ Public Class PagesTests
     End Sub
 
     <Fact>
+    Public Sub ReadButton_EmptyLogEmptiesTheGrid()
+        PutAlarmLog()
+        Assert.True(ReadAlarmlog())
+        Assert.True(ReadWriteData(ModAddr, 6, &HA000, 0, 0))
+        Page.Show()
+        Page.Button1.PerformClick()
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   If d.Modal Then t.Stop() : d.Close() : Exit For
+                               Next
+                           End Sub
+        t.Start()
+        IXVAVIK_Main()
+        Assert.Equal(0, Page.DataGridView1.Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub ClearButton_EmptiesTheGridAndTheControllerLog()
         PutAlarmLog()
         Assert.True(ReadAlarmlog())
