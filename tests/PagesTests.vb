@@ -65,19 +65,37 @@ Public Class PagesTests
     End Sub
 
     <Fact>
-    Public Sub VariableDialogOK_WritesTheChoiceIntoTheCurrentCell()
-        Dim cell As New PLC_Variable
-        PLC_Variable.CurrentVar = cell
-        Dim f As New Frm_Variable
-        f.Show()
-        f.CboName.SelectedIndex = 2
-        f.ComboBox2.SelectedIndex = Variable_Type.变量
-        f.ComboBox1.SelectedIndex = 0
-        f.ComboBox3.SelectedIndex = Variable_Operator.非
-        Dim op As String = f.ComboBox3.Text
-        f.Btn_OK.PerformClick()
-        Assert.Equal(2, CInt(cell.VarIndex))
-        Assert.Equal(Variable_Operator.非, cell.VarOperate)
-        Assert.Equal("X3 = " & op & "(X1)", cell.Label2.Text)
+    Public Sub VariableDialogOK_PutsTheCellIntoItsRowAndTheReopenedPageShowsIt()
+        Mod_PLCReadWrite.PLC_Count = 0
+        Dim page As Frm_PLC = Global.IXVAVIK.My.MyProject.Forms.Frm_PLC
+        page.Show()
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   Dim f As Frm_Variable = TryCast(d, Frm_Variable)
+                                   If f Is Nothing Then Continue For
+                                   t.Stop()
+                                   f.CboName.SelectedIndex = 2
+                                   f.ComboBox2.SelectedIndex = Variable_Type.常量
+                                   f.ComboBox1.Text = "250"
+                                   f.ComboBox4.SelectedIndex = Variable_Type.配置量
+                                   f.ComboBox5.Text = "100"
+                                   f.ComboBox3.SelectedIndex = Variable_Operator.大于
+                                   f.Btn_OK.PerformClick()
+                                   Exit For
+                               Next
+                           End Sub
+        t.Start()
+        Dim cell As PLC_Variable = page.FlowLayoutPanel1.Controls(0)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cell.Label2, {EventArgs.Empty})
+        Assert.Equal("X3 = >(250,P100)", cell.Label2.Text)
+        Assert.Equal(1, Mod_PLCReadWrite.PLC_Count)
+        Assert.Equal(New Byte() {2, 12, 1, 3, 250, 0, 0, 0, 100, 0, 0, 0, 0, 0, 0, 0}, TwoToOneArray(PLC_Logic_Data, 1))
+        page.Close()
+        page = Global.IXVAVIK.My.MyProject.Forms.Frm_PLC
+        page.Show()
+        Assert.Equal(2, page.FlowLayoutPanel1.Controls.Count)
+        Assert.Equal("X3 = >(250,P100)", CType(page.FlowLayoutPanel1.Controls(0), PLC_Variable).Label2.Text)
+        page.Close()
     End Sub
 End Class
