@@ -176,6 +176,7 @@ Partial Public Class FrmMain
                     ReadWriteFlag = 1
                     fr.Enabled = False
                     fr.Enabled = True
+                    ReadWriteFlag = 0 ' Under Mono a modal box toggles fr.Enabled too; none may serve this request later.
                     TALDAVEX6DGMenuItem.PerformClick()
                     ' This is set again after PerformClick so the flag is True when the PLC window
                     ' opens, whatever the menu handler did.

@@ -429,6 +429,7 @@ Partial Public Class FrmMain
                     ' Setting Enabled to False and back to True makes it change twice, so
                     ' EnabledChanged fires even when fr was already enabled.
                     fr.Enabled = False : fr.Enabled = True
+                    ReadWriteFlag = 0 ' Under Mono a modal box toggles fr.Enabled too; none may serve this request later.
                     TALDAVEX6DGMenuItem.PerformClick()
                     OpenFileNowFlag = False
                 ElseIf (InitializeString = "IXVAVIK-BTB") Then
@@ -457,6 +458,7 @@ Partial Public Class FrmMain
 
                     ReadWriteFlag = 1
                     fr.Enabled = False : fr.Enabled = True
+                    ReadWriteFlag = 0 ' Under Mono a modal box toggles fr.Enabled too; none may serve this request later.
                 Else
                     ' Unknown module type: nothing is loaded and InitValue(0) keeps its previous
                     ' type.

@@ -15,6 +15,7 @@ Partial Public Class FrmMain
             ReadWriteFlag = 2
             fr.Enabled = False
             fr.Enabled = True
+            ReadWriteFlag = 0 ' Under Mono a modal box toggles fr.Enabled too; none may serve this request later.
             Print(FileNum, "File version = Ver" & Application.ProductVersion & vbCrLf)
             TALDAVEX6MainF.PLC_To_Config_string_define()
             ' InitValue(1) = 0 selects the Chinese label; the file-name label below treats 1 as

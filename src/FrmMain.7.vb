@@ -581,6 +581,7 @@ Partial Public Class FrmMain
         ReadWriteFlag = 1
         fr.Enabled = 0
         fr.Enabled = 1
+        ReadWriteFlag = 0 ' Under Mono a modal box toggles fr.Enabled too; none may serve this request later.
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Only OK changes CancelFlag. Cancel or closing the box leaves it as it was.

@@ -91,6 +91,7 @@ Partial Public Class FrmMain
         ReadWriteFlag = 1
         fr.Enabled = False
         fr.Enabled = True
+        ReadWriteFlag = 0 ' Under Mono a modal box toggles fr.Enabled too; none may serve this request later.
         ' All four menu items share this handler and each pair does the same thing; the model
         ' comes from the sender's Name, so a renamed menu item leaves the title and tree
         ' unchanged.
@@ -151,6 +152,7 @@ Partial Public Class FrmMain
             ReadWriteFlag = 2
             fr.Enabled = False
             fr.Enabled = True '刷新前端窗体顺序
+            ReadWriteFlag = 0 ' Under Mono a modal box toggles fr.Enabled too; none may serve this request later.
 
             ' InitValue(1) = 0 selects Chinese text throughout, any other value English.
             If InitValue(1) = 0 Then

@@ -120,8 +120,10 @@ Partial Class Frm_Input
         Define.ReadWriteFlag = 0
     End Sub
 
-    Private Sub Frm_Input_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        WriteValue()
+    ' Under Mono a closed MDI page is disposed before FormClosed, and its DropDown boxes then read
+    ' "", so the page is stored at FormClosing, while the typed names are still there.
+    Private Sub Frm_Input_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing, Me.FormClosed
+        If Not IsDisposed Then WriteValue()
     End Sub
 
     Public Sub ReadValue()

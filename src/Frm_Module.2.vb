@@ -2,9 +2,9 @@ Partial Public Class Frm_Module
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Runs whenever Enabled changes in either direction and never checks which, so a pending
-    ''' ReadWriteFlag request is served at the next change, whether the form is being enabled or
-    ''' disabled.
+    ''' Runs whenever Enabled changes in either direction and never checks which, so a ReadWriteFlag
+    ''' request is served at the first change of the toggle that made it; that toggle then clears it,
+    ''' so no later change (under Mono, any modal box) serves it again.
     ''' </summary>
     Private Sub Frm_Module_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If ReadWriteFlag = 1 Then                                                 '如需要从PLC读数据到窗体

@@ -312,7 +312,8 @@ Module TALDAVEX6MainF
         ReadConfig = False
         ' While Com_Hold is set, the function returns False without touching the port.
         If Com_Hold Then Exit Function
-        ReadWriteFlag = 1
+        ' No ReadWriteFlag request here: the toggle after a good read makes its own, and under Mono
+        ' the failure box below would serve one left pending on the open page.
         ' InData is preloaded with the defaults, so any entry ReadModConfig does not overwrite
         ' holds its default rather than data from an earlier read.
         InitConfig.CopyTo(InData, 0)
@@ -1332,6 +1333,7 @@ Module TALDAVEX6MainF
                     ReadWriteFlag = 1 '转成写文字
                     FrmMain.fr.Enabled = False
                     FrmMain.fr.Enabled = True '刷新数据
+                    ReadWriteFlag = 0 ' Under Mono a modal box toggles fr.Enabled too; none may serve this request later.
                     FrmMain.ToolStripLabel4.Text = IIf(InitValue(1) = 1, "Current Module:", "当前模块：")
                     FrmMain.ToolStripLabel4.Visible = True
                     OpenFileNowFlag = True
@@ -1380,6 +1382,7 @@ Module TALDAVEX6MainF
                         ReadWriteFlag = 2
                         FrmMain.fr.Enabled = False
                         FrmMain.fr.Enabled = True
+                        ReadWriteFlag = 0 ' Under Mono a modal box toggles fr.Enabled too; none may serve this request later.
                         ' The strings must be packed into IndataConfig before WriteConfig runs,
                         ' because WriteConfig sends them from indexes 2213 to 5132.
                         String_To_IndataConfig()

@@ -107,4 +107,23 @@ Public Class ConfigPagesTests
         WorkNum = 0
     End Sub
 
+
+    ''' <summary>
+    ''' The program shows a page as a maximized MDI child of the main window and closes it when
+    ''' another page is chosen; under Mono the closed page is disposed before FormClosed.
+    ''' </summary>
+    <Fact>
+    Public Sub InputPage_KeepsATypedNameWhenThePageIsClosedInTheMainWindow()
+        ResetData()
+        Input_Frm_Num = 1
+        Using main As New Form With {.IsMdiContainer = True}
+            main.Show()
+            Dim f As New Frm_Input With {.MdiParent = main, .WindowState = FormWindowState.Maximized}
+            f.Show()
+            Find(f, "ComboBox1").Text = "燃油泄漏"
+            f.Close()
+        End Using
+        Assert.Equal("燃油泄漏", Config_string_define_CN(4))
+    End Sub
+
 End Class

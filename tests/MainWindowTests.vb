@@ -168,4 +168,31 @@ Public Class MainWindowTests
         Dim lines() As String = IO.File.ReadAllLines(Application.StartupPath & "\PrintConfigTemp.hgm")
         Assert.Equal({"控制器型号=IXVAVIK", "额定电压(V)=4000"}, lines.Take(2).ToArray())
     End Sub
+
+    ''' <summary>
+    ''' 新建 on the start page (which has no EnabledChanged handler) leaves its read request unserved.
+    ''' Under Mono the Save As dialog toggles the open page's Enabled as well: the edit made on
+    ''' 模块设置 must still reach the file, not be reloaded from the defaults.
+    ''' </summary>
+    <Fact>
+    Public Sub AnEditOnAPageSurvivesTheDialogsIntoSaveAs()
+        Dim f As FrmMain = MainWindow()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "IXVAVIK-main-window-edit.hgm")
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(0)
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(1)
+        Assert.Equal("Frm_Display_MC", f.fr.GetType().Name)
+        Using Answer("")
+            f.TALDAVEX6DGMenuItem1.PerformClick()
+        End Using
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes(6)
+        CType(f.fr.Controls.Find("ComboBox3", True)(0), ComboBox).SelectedIndex = 1
+        CType(f.fr.Controls.Find("CheckBox14", True)(0), CheckBox).Checked = True
+        Using Answer(file, "")
+            f.另存为ToolStripMenuItem.PerformClick()
+        End Using
+        Dim lines() As String = IO.File.ReadAllLines(file)
+        IO.File.Delete(file)
+        Assert.Contains(GetName(264 + 2) & " = 1", lines)
+        Assert.Contains(GetName(1197) & " = 1", lines)
+    End Sub
 End Class
