@@ -46,7 +46,7 @@ Partial Class MyControl
         Me.myTrackBar1.LargeChange = 1
         Me.myTrackBar1.Location = New System.Drawing.Point(130, 6)
         Me.myTrackBar1.Name = "myTrackBar1"
-        Me.myTrackBar1.Size = New System.Drawing.Size(170, 26)
+        Me.myTrackBar1.Size = New System.Drawing.Size(140, 26)
         Me.myTrackBar1.TabIndex = 1
         Me.myTrackBar1.TickStyle = System.Windows.Forms.TickStyle.None
         '

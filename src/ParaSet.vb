@@ -102,18 +102,20 @@ Module ParaSet
     Public Local_Type_E() As String = Local_Type_C
 
     ''' <summary>
-    ''' Settings whose values nothing in the program names: one entry for the value 0 each.
+    ''' Settings whose values nothing in the program names or bounds: power-on mode (word 264),
+    ''' start mode (268), SG work mode (1112), engine type (292) and input active range (word +2
+    ''' of an input block). Numbered 0 to 7, as many as the other small unnamed lists.
     ''' </summary>
-    Public ShangDianModule_C() As String = {"模块上电模式0"}
-    Public ShangDianModule_E() As String = {"Power On Mode 0"}
-    Public KaiJiModule_C() As String = {"开机模式0"}
-    Public KaiJiModule_E() As String = {"Start Mode 0"}
-    Public SGWorkMode_C() As String = {"轴带工作模式0"}
-    Public SGWorkMode_E() As String = {"SG Work Mode 0"}
-    Public EngineType_C() As String = {"发动机类型0"}
-    Public EngineType_E() As String = {"Engine Type 0"}
-    Public InputRanage_C() As String = {"有效范围0"}
-    Public InputRanage_E() As String = {"Active Range 0"}
+    Public ShangDianModule_C() As String = Numbered("模块上电模式", 8)
+    Public ShangDianModule_E() As String = Numbered("Power On Mode ", 8)
+    Public KaiJiModule_C() As String = Numbered("开机模式", 8)
+    Public KaiJiModule_E() As String = Numbered("Start Mode ", 8)
+    Public SGWorkMode_C() As String = Numbered("轴带工作模式", 8)
+    Public SGWorkMode_E() As String = Numbered("SG Work Mode ", 8)
+    Public EngineType_C() As String = Numbered("发动机类型", 8)
+    Public EngineType_E() As String = Numbered("Engine Type ", 8)
+    Public InputRanage_C() As String = Numbered("有效范围", 8)
+    Public InputRanage_E() As String = Numbered("Active Range ", 8)
 
     ''' <summary>Controller RS485 baud rate (word 643), the rates the PC side offers.</summary>
     Public Com_C() As String = {"2400", "4800", "9600", "19200"}

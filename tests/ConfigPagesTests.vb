@@ -40,6 +40,18 @@ Public Class ConfigPagesTests
     End Sub
 
     <Fact>
+    Public Sub ModulePage_KeepsAPowerOnModeAboveZero()
+        ResetData()
+        IndataConfig(264) = 2       ' power-on mode
+        Using f As New Frm_Module
+            f.Show()
+            Assert.Equal(2, CType(Find(f, "ComboBox1"), ComboBox).SelectedIndex)
+            f.Close()
+        End Using
+        Assert.Equal(2US, IndataConfig(264))
+    End Sub
+
+    <Fact>
     Public Sub InputPage_ReadsAndWritesTheModuleItWasOpenedFor()
         ResetData()
         Input_Frm_Num = 29                    ' DIN16-1 inputs 9-16: 691 + 5 per input
