@@ -2,9 +2,10 @@ Partial Class Frm_Input
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' 每个输入口占一组字（Input_Config）：+0 输入功能，+1 有效类型，+2 有效范围，+3 有效动作，+4 输入延时。
-    ''' 主板输入口每口15字（Add_Start = 371，第9口在 326），DIN16 每口5字（651/691/731/771 起）。
-    ''' 下标 k 即 ComboBoxNum_SelectedIndexChanged 里的 Add_XF。
+    ''' Each input port has a group of words (Input_Config): +0 input function, +1 active type,
+    ''' +2 active range, +3 active action, +4 input delay. A main-board port has 15 words (Add_Start =
+    ''' 371, the ninth port at 326), a DIN16 port 5 words (from 651/691/731/771). The index k is the
+    ''' Add_XF of ComboBoxNum_SelectedIndexChanged.
     ''' </summary>
     Private Function Fn_CB() As ComboBox()
         Return New ComboBox() {ComboBox2, ComboBox32, ComboBox7, ComboBox12, ComboBox17, ComboBox22, ComboBox27, ComboBox37, ComboBox42}
@@ -29,14 +30,14 @@ Partial Class Frm_Input
     End Function
 
     ''' <summary>
-    ''' DIN16 页只有8个口（第9组隐藏）。
+    ''' A DIN16 page has only 8 ports (the ninth group is hidden).
     ''' </summary>
     Private Function PortCount() As Integer
         Return IIf(Input_Frm_Num < 20, 9, 8)
     End Function
 
     ''' <summary>
-    ''' 第 k 口的首字地址。主板第9口（Add_XF 8）固定在 311 + 15。
+    ''' The first word of port k. The main board's ninth port (Add_XF 8) is fixed at 311 + 15.
     ''' </summary>
     Private Function PortAddr(ByVal k As Integer) As Integer
         If Input_Frm_Num < 20 Then
@@ -47,8 +48,8 @@ Partial Class Frm_Input
     End Function
 
     ''' <summary>
-    ''' 传给 WriteValue(ComboBox, inputindex) 的序号。主板第1-6口为字符串 4-9，第7、8、9口为字符串 0、1、2
-    ''' （与 Config_string_addr_init 一致），DIN16 为 Input_Frm_Num + k。
+    ''' The number passed to WriteValue(ComboBox, inputindex). Main-board ports 1-6 are strings 4-9,
+    ''' ports 7, 8 and 9 strings 0, 1 and 2 (as in Config_string_addr_init); DIN16 is Input_Frm_Num + k.
     ''' </summary>
     Private Function StrIndex(ByVal k As Integer) As Integer
         If Input_Frm_Num < 20 Then
@@ -58,7 +59,7 @@ Partial Class Frm_Input
     End Function
 
     ''' <summary>
-    ''' 与 WriteValue(ComboBox, inputindex) 相同的字符串位置。
+    ''' The same string slot as WriteValue(ComboBox, inputindex).
     ''' </summary>
     Private Function StrSlot(ByVal inputindex As Integer) As Integer
         If inputindex < 20 Then
@@ -70,7 +71,8 @@ Partial Class Frm_Input
     End Function
 
     ''' <summary>
-    ''' 用户权限表中的段与位：主板输入段 38，DIN16-1 段 62，DIN16-2 段 67，每个字一位。
+    ''' Section and bit in the user rights table: main-board inputs section 38, DIN16-1 section 62,
+    ''' DIN16-2 section 67, one bit a word.
     ''' </summary>
     Private Sub LevelPos(ByVal k As Integer, ByRef section As UShort, ByRef bit As UShort, ByRef count As UShort)
         If Input_Frm_Num < 20 Then
@@ -189,7 +191,8 @@ Partial Class Frm_Input
                 IndataConfig(PortAddr(k) + 4) = Delay_TB(k).Value
                 WriteValue(Text_CB(k), StrIndex(k))
                 WriteValue(TextUS_CB(k), StrIndex(k), 1)
-                ' 中文显示内容里控制器字库没有的字要随配置一起写入。
+                ' Collects the characters of the display text that the controller's font lacks
+                ' (LabelStrWord, ByteNum, WriteChinese); nothing sends them with the configuration.
                 InPortZK(Text_CB(k))
             Next
         Catch ex As Exception

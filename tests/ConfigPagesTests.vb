@@ -119,7 +119,6 @@ Public Class ConfigPagesTests
         WorkNum = 0
     End Sub
 
-
     ''' <summary>
     ''' The program shows a page as a maximized MDI child of the main window and closes it when
     ''' another page is chosen; under Mono the closed page is disposed before FormClosed.
