@@ -25,7 +25,9 @@ Public Class Frm_DefXY
         Define.ReadWriteFlag = 0
     End Sub
 
-    Private Sub Frm_DefXY_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click, Panel1.Click, DataGridView1.Click
+    ' The grid hides the box on MouseDown, not Click: Mono raises the grid's Click after CellClick,
+    ' which has just shown the box over the cell, so a Click would hide it again at once.
+    Private Sub Frm_DefXY_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click, Panel1.Click, DataGridView1.MouseDown
         ComboBox1.Visible = False
     End Sub
 
