@@ -299,9 +299,9 @@ Partial Public Class FrmMain
         ' Out-of-range or non-numeric input falls back to address 1. Val reads leading digits, so
         ' "300" becomes 1 and "12ab" becomes 12.
         ModAddr = IIf(Val(ToolStripTextBox3.Text) > 254 Or Val(ToolStripTextBox3.Text) < 1, 1, Val(ToolStripTextBox3.Text))
-        ' Str puts a leading space before non-negative numbers, so the box is rewritten with the
-        ' plain number. Assigning text equal to the current text does not raise TextChanged again.
-        If ToolStripTextBox3.Text <> Str(ModAddr) Then
+        ' The box is rewritten only when its text is not already the plain number (input that fell
+        ' back or had trailing characters), so a digit being typed stays where it is typed.
+        If ToolStripTextBox3.Text <> CStr(ModAddr) Then
             ToolStripTextBox3.Text = ModAddr
         End If
     End Sub

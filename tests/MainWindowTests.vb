@@ -197,4 +197,22 @@ Public Class MainWindowTests
         Assert.Contains(GetName(264 + 2) & " = 1", lines)
         Assert.Contains(GetName(1197) & " = 1", lines)
     End Sub
+
+    ''' <summary>
+    ''' The tool strip's 地址 box, typed into as a user would, a key at a time: each digit must land
+    ''' after the one before it (under Mono, rewriting the box's text selects all of it), and an
+    ''' address out of range falls back to 1.
+    ''' </summary>
+    <Fact>
+    Public Sub TypingAnAddressSetsIt()
+        Dim box As ToolStripComboBox = MainWindow().ToolStripTextBox3
+        For Each typed As String In {"25", "300"}
+            box.SelectAll()
+            For Each key As Char In typed
+                box.ComboBox.SelectedText = key
+            Next
+            Assert.Equal(If(typed = "25", "25", "1"), box.Text)
+            Assert.Equal(CByte(box.Text), ModAddr)
+        Next
+    End Sub
 End Class
