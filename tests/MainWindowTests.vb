@@ -206,12 +206,12 @@ Public Class MainWindowTests
     <Fact>
     Public Sub TypingAnAddressSetsIt()
         Dim box As ToolStripComboBox = MainWindow().ToolStripTextBox3
-        For Each typed As String In {"25", "300"}
+        For Each c In {(Typed:="25", Shown:="25"), (Typed:="300", Shown:="1")}
             box.SelectAll()
-            For Each key As Char In typed
+            For Each key As Char In c.Typed
                 box.ComboBox.SelectedText = key
             Next
-            Assert.Equal(If(typed = "25", "25", "1"), box.Text)
+            Assert.Equal(c.Shown, box.Text)
             Assert.Equal(CByte(box.Text), ModAddr)
         Next
     End Sub
