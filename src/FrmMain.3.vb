@@ -254,7 +254,7 @@ Partial Public Class FrmMain
                                         IndataConfig(i) = LTrim(StrNowLine)
                                     Else
                                         If i < 2213 Then
-                                            i = 2213
+                                            i = 2212
                                         Else
                                             If i < 2213 + 146 Then
                                                 Config_string_define_CN(i - 2213) = LTrim(StrNowLine)
