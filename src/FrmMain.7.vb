@@ -225,11 +225,11 @@ Partial Public Class FrmMain
             End With
             With TreeView1.Nodes(0).Nodes(11).Nodes(0).Nodes(0).Nodes '"EXT_SET->EXT_DIN->DICFG"
                 .Add("Digital Inputs(1-8)")
-                .Add("Digital Inputs(9-13)")
+                .Add("Digital Inputs(9-16)")
             End With
             With TreeView1.Nodes(0).Nodes(11).Nodes(0).Nodes(1).Nodes '"EXT_SET->EXT_DIN->DICFG"
                 .Add("Digital Inputs(1-8)")
-                .Add("Digital Inputs(9-13)")
+                .Add("Digital Inputs(9-16)")
             End With
             TreeView1.Nodes.Add("Module Monitoring")
             With TreeView1.Nodes(1).Nodes
