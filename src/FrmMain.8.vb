@@ -24,9 +24,9 @@ Partial Public Class FrmMain
     Public Function GetPage(ByVal WebUrl As String) As String
         Dim strUrl As String = WebUrl
         Dim myWebClient As System.Net.HttpWebRequest
-        Dim myWebResponce As System.Net.HttpWebResponse
+        Dim myWebResponce As System.Net.HttpWebResponse = Nothing
         Dim myuri As Uri = New Uri(strUrl)
-        Dim myReader As System.IO.StreamReader
+        Dim myReader As System.IO.StreamReader = Nothing
         ' Lazy match up to the first .rar followed by a double quote, as in an href attribute; the
         ' dots in the pattern match any character, so the literal ".rar" plus quote is checked
         ' again below.
@@ -38,8 +38,8 @@ Partial Public Class FrmMain
         Try
             myWebClient = HttpWebRequest.Create(myuri)
             myWebClient.Method = "GET"
-            myWebResponce = myWebClient.GetResponse
             myWebClient.KeepAlive = False
+            myWebResponce = myWebClient.GetResponse
             myReader = New System.IO.StreamReader(myWebResponce.GetResponseStream, System.Text.Encoding.GetEncoding("GB2312"))
             '逐行读取信息
             While Not myReader.EndOfStream
@@ -68,6 +68,9 @@ Partial Public Class FrmMain
             ' return an empty string.
             NetErr = True
             Return actName
+        Finally
+            If myReader IsNot Nothing Then myReader.Close()
+            If myWebResponce IsNot Nothing Then myWebResponce.Close()
         End Try
 
     End Function
@@ -78,7 +81,7 @@ Partial Public Class FrmMain
     Private Sub TALDAVEX6ToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TALDAVEX6DGMenuItem1.Click, TALDAVEX6DGMenuItem2.Click, TALDAVEX6BTBMenuItem1.Click, TALDAVEX6BTBMenuItem2.Click
         Dim Controller_text As String = ""
         ' Cancel leaves the current configuration untouched.
-        If MsgBox(Info(ParaSet.info_Text.新建), vbQuestion + vbCritical + vbOKCancel, Info(ParaSet.info_Text.警告)) <> vbOK Then
+        If MsgBox(Info(ParaSet.info_Text.新建), vbQuestion + vbOKCancel, Info(ParaSet.info_Text.警告)) <> vbOK Then
             Exit Sub
         End If
         Dim Value As ToolStripMenuItem
@@ -163,8 +166,8 @@ Partial Public Class FrmMain
             ' For other models only the model line is written.
             If InitValue(0) = "IXVAVIK" Then
                 For i = 0 To 2358 Step 1
-                    ' Exactly 32768 takes the unsigned path; only larger values go through Cint16.
-                    If IndataConfig(i) > 32768 Then
+                    ' 32768 and larger values go through Cint16; smaller ones take the unsigned path.
+                    If IndataConfig(i) >= 32768 Then
                         TEMP = GetName(i) & "=" & CStr(Cint16(IndataConfig(i)))
                     Else
                         TEMP = GetName(i) & "=" & CStr(CUInt(IndataConfig(i)))
@@ -179,7 +182,8 @@ Partial Public Class FrmMain
                             ' Assigning i inside the For makes the loop skip the rest of this
                             ' range; only i = 316 is written here and the next pass starts at 326.
                             ' The blocks below repeat this every 15 registers, with j shifted 10
-                            ' further down each time.
+                            ' further down each time. So each input prints only its five settings; the
+                            ' text words after them are skipped or overwritten by the next input.
                             i = 325
                         Case 326 To 331
                             j = i - 10
