@@ -126,6 +126,25 @@ Partial Public Class Frm_Display_Data
                 Label8.Text = Get_Output_String(548, 0, False)
                 LedDisplayN_Green_L(Button15, BitData(39), 14)
 
+                Button16.Visible = False
+                Button17.Visible = False
+                Button18.Visible = False
+                Button19.Visible = False
+                Button20.Visible = False
+                Button21.Visible = False
+                Button22.Visible = False
+                Button23.Visible = False
+                Button24.Visible = False
+                Button25.Visible = False
+                Button26.Visible = False
+                Button27.Visible = False
+                Button28.Visible = False
+                Button29.Visible = False
+                Button30.Visible = False
+                Button31.Visible = False
+                Button32.Visible = False
+                Button33.Visible = False
+
             ElseIf RealTimeData(109) >= 50 Then
                 Label42.Text = Get_Output_String(492, 0, False)
                 LedDisplayN_Green_L(Button1, BitData(39), 0)
@@ -156,8 +175,7 @@ Partial Public Class Frm_Display_Data
                 LedDisplayN_Green_L(Button15, BitData(39), 11)
 
                 ' Each pair of buttons is shown only when ModConfig at its output's label index
-                ' holds &H50. Below 50 these buttons are never touched, so they keep whatever
-                ' visibility they last had.
+                ' holds &H50. Below 50 these buttons are hidden.
                 Button16.Visible = IIf(ModConfig(492) = &H50, True, False)
                 Button17.Visible = IIf(ModConfig(492) = &H50, True, False)
                 Button18.Visible = IIf(ModConfig(496) = &H50, True, False)
