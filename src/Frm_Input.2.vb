@@ -336,11 +336,11 @@ Partial Class Frm_Input
                 If (Asc(DrawStr) < 0) Or (Asc(DrawStr) >= 128) Then
                     ' Characters with Asc 128 or AscW below 247 are passed over.
                     If Asc(DrawStr) = 128 Or AscW(DrawStr) < 247 Then
-                    ElseIf (InStr(StrWord, DrawStr, CompareMethod.Text) = 0) Or InStr(OtherStrWord, DrawStr, CompareMethod.Text) Or InStr(LabelStrWord, DrawStr, CompareMethod.Text) Then
+                    ElseIf (InStr(StrWord, DrawStr, CompareMethod.Text) = 0) And (InStr(OtherStrWord, DrawStr, CompareMethod.Text) = 0) And (InStr(LabelStrWord, DrawStr, CompareMethod.Text) = 0) Then
                         LabelStrWord = LabelStrWord + DrawStr
                         ' Adding &H10000 and dropping the first digit pads the code to four hex
                         ' digits. Example: &H41 becomes "10041", which is kept as "0041".
-                        LabelStrWordUcode = LabelStrWordUcode + Mid(Hex(AscW(LabelStrWord) + &H10000), 2, 4) '得到UNICODE码
+                        LabelStrWordUcode = LabelStrWordUcode + Mid(Hex(AscW(DrawStr) + &H10000), 2, 4) '得到UNICODE码
                         ByteNum = ByteNum + GetZiku(DrawStr)
                         Wi = CShort(Wi + 1)
                         WriteChinese = True
