@@ -1,8 +1,7 @@
 Public Class Frm_LoadLevels
     ''' <summary>
-    ''' Power factor computed in kvar mode, rounded to 3 or 4 decimals. Button4 sends it times 1000,
-    ''' and RadioButton_Process uses it to seed TrackBar3 when switching to power-factor mode, so
-    ''' the operating point carries over.
+    ''' Power factor computed in kvar mode, rounded to 3 or 4 decimals. RadioButton_Process uses it
+    ''' to seed TrackBar3 when switching to power-factor mode, so the operating point carries over.
     ''' </summary>
     Private PFFolat As Single
     ''' <summary>
@@ -284,7 +283,7 @@ Public Class Frm_LoadLevels
             End If
             Label24.Text = Format(TrackBar2.Value / 10, "###0.0") & "%(" & Format(IndataConfig(Start_Add + 61) * TrackBar2.Value / 1000, "0.0") & "kW)"
             Label22.Text = Format(TrackBar3.Value / 10, "###0.0") & "%(" & Format(WuGong * TrackBar3.Value / 1000, "0.0") & "kvar " & Format(PF, "0.00") & " lag)"
-            ' Rounded to three decimals before Button4 scales it by 1000.
+            ' Rounded to three decimals.
             PFFolat = CInt(PF * 1000) / 1000
         ElseIf RadioButton4.Checked Then
             If ((TrackBar2.Value * IndataConfig(Start_Add + 61)) ^ 2 / ((TrackBar3.Value / 100) ^ 2) - (TrackBar2.Value * IndataConfig(Start_Add + 61)) ^ 2 <> 0) And (TrackBar3.Value / 100 <> 0) Then
@@ -575,8 +574,8 @@ Public Class Frm_LoadLevels
             JZDataBuf(1) = TrackBar3.Value
         Else
             JZDataBuf(0) = 1
-            ' Example: PFFolat 0.8 is sent as 800.
-            JZDataBuf(1) = PFFolat * 1000
+            ' TrackBar3 already holds PF times 1000 in this mode. Example: PF 0.8 is sent as 800.
+            JZDataBuf(1) = TrackBar3.Value
         End If
         ComCmd.WriteJZData = 8245
         WorkNum = 8
