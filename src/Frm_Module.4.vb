@@ -59,12 +59,12 @@ Partial Public Class Frm_Module
 
                 writeLevel(1435, 88, 35, User1_CB13.Checked, 1)
 
-                writeLevel(1435, 88, 35, User2_CB13.Checked, 1)
+                writeLevel(1574, 88, 35, User2_CB13.Checked, 1)
 
-                writeLevel(1574, 88, 40, User1_CB14.Checked, 4)
+                writeLevel(1435, 88, 40, User1_CB14.Checked, 4)
                 writeLevel(1574, 88, 40, User2_CB14.Checked, 4)
 
-                writeLevel(1574, 88, 34, User1_CB15.Checked, 1)
+                writeLevel(1435, 88, 34, User1_CB15.Checked, 1)
                 writeLevel(1574, 88, 34, User2_CB15.Checked, 1)
 
                 writeLevel(1435, 88, 44, User1_CB16.Checked, 1)
@@ -74,7 +74,7 @@ Partial Public Class Frm_Module
                 writeLevel(1574, 88, 45, User2_CB17.Checked, 1)
 
                 writeLevel(1435, 31, 4, User1_CB18.Checked, 1)
-                writeLevel(1435, 31, 4, User2_CB18.Checked, 1)
+                writeLevel(1574, 31, 4, User2_CB18.Checked, 1)
 
                 writeLevel(1435, 88, 61, User1_CB19.Checked, 1)
                 writeLevel(1574, 88, 61, User2_CB19.Checked, 1)
