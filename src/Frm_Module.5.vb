@@ -27,10 +27,11 @@ Partial Public Class Frm_Module
                     lab.Image = My.Resources.Resources.闭眼
                     TextBox1.UseSystemPasswordChar = True
                     TextBox1.Enabled = False
-                    ' Power 4 or 5 edits Start_Add + 3, power 1 edits slot 1435 and power 2 edits
-                    ' slot 1574. Any other level saves nothing. Slots 1435 and 1574 are the same
-                    ' ones TextBox2 and TextBox3 write.
-                    If OperatePower = 4 Or OperatePower = 5 Then
+                    ' The value goes back to the slot it was shown from: Start_Add + 3 for power 4
+                    ' or 5, and for every level while RealTimeData(109) is below 42; otherwise
+                    ' slot 1435 for power 1 and slot 1574 for power 2. Any other level saves
+                    ' nothing. Slots 1435 and 1574 are the same ones TextBox2 and TextBox3 write.
+                    If OperatePower = 4 Or OperatePower = 5 Or RealTimeData(109) < 42 Then
                         IndataConfig(Start_Add + 3) = Val(TextBox1.Text)
                     ElseIf OperatePower = 1 Then
                         IndataConfig(1435) = Val(TextBox1.Text)
@@ -103,7 +104,9 @@ Partial Public Class Frm_Module
             If InPW.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                 ' Cancelling the login takes the tick back off, so the box only stays checked
                 ' after a login.
+                RemoveHandler CheckBox15.CheckedChanged, AddressOf CheckBox15_CheckedChanged
                 CheckBox15.Checked = False
+                AddHandler CheckBox15.CheckedChanged, AddressOf CheckBox15_CheckedChanged
                 Exit Sub
             End If
         End If
