@@ -28,8 +28,10 @@ Public Class Frm_Output_Exp
 
     '---------窗体关闭事件处理-----窗体关闭写数据库---
     Private Sub Frm_Output_Exp_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing the form always stores the current selections, with no prompt.
-        WriteValue()
+        ' Closing the form stores the current selections, with no prompt, once they were loaded.
+        If Display_Over Then
+            WriteValue()
+        End If
     End Sub
 
 
@@ -248,7 +250,6 @@ Public Class Frm_Output_Exp
         ' The lists must be filled before ReadValue. Setting SelectedIndex beyond Items.Count - 1
         ' throws ArgumentOutOfRangeException.
         ReadValue()
-        Display_Over = True
 
     End Sub
 
@@ -340,9 +341,12 @@ Public Class Frm_Output_Exp
 
                 GroupIndex = GroupIndex + 1
             Next
+            ' Only a whole load lets closing store the selections.
+            Display_Over = True
         Catch ex As Exception      '错误处理
             ' Any failure while loading ends the whole read with one message naming this form.
             MsgBox(Me.Text & "   " & Common.Info(ParaSet.info_Text.读取配置数据错误))
+            Display_Over = False
         End Try
     End Sub
 
