@@ -653,11 +653,11 @@ Partial Module Initial_Value
             ' put at 1259 for heavy load 5.
             GetName(1259) = "重载1"   'A
             ' 1435 sits directly after the last heavy load entry at 1434. Entries 1436 to 1572 and
-            ' 1575 to 1711 stay Nothing, and 1573 and 1712 get the same text.
+            ' 1575 to 1711 stay Nothing, and 1573 and 1712 name users 1 and 2.
             GetName(1435) = "密码1"  'A
             GetName(1573) = "用户1"  'A
             GetName(1574) = "密码2"  'A
-            GetName(1712) = "用户1"  'A
+            GetName(1712) = "用户2"  'A
             ' Only the first and last of the 501 user protocol entries are named. 1713 + 500 =
             ' 2212, one below where the labels start at 2213, and 1714 to 2211 stay Nothing.
             GetName(1713) = "用户自定义协议0"  'A
@@ -940,10 +940,10 @@ Partial Module Initial_Value
             GetName(Temp + 6) = "Over Voltage Value"
             'Under Voltage Value
             GetName(Temp + 7) = "Under Voltage Value"
-            ' 264 + 26 = 290, where this branch starts the on-board inputs.
-            Temp = Temp + 26
+            ' 264 + 47 = 311, where this branch starts the on-board inputs.
+            Temp = Temp + 47
             '数字输入包括15个设置
-            For k = 1 To 10
+            For k = 1 To 12
                 'Input Settings
                 GetName(Temp + 0) = "Input " & k & " Settings"   'A
                 'valid type
@@ -955,7 +955,7 @@ Partial Module Initial_Value
                 'input delay(s)
                 GetName(Temp + 4) = "Input " & k & " input delay(s)"  'A
                 ' Temp steps 15 per input although only five settings are named, so input k starts
-                ' at 290 + (k − 1) × 15 and ten inputs end at 439. The other ten slots of each
+                ' at 311 + (k − 1) × 15 and twelve inputs end at 490. The other ten slots of each
                 ' input stay Nothing.
                 Temp = Temp + 15
             Next
@@ -965,15 +965,15 @@ Partial Module Initial_Value
                 GetName(Temp + 1) = "Output " & k & " Settings"   'A
                 '数字输出口1有效类型  Output 1 valid type
                 GetName(Temp + 0) = "Output " & k & " valid type"   'A
-                ' Outputs occupy 440 to 499, four entries each, with only +0 and +1 named.
+                ' Outputs occupy 491 to 550, four entries each, with only +0 and +1 named.
                 Temp = Temp + 4
             Next
-            ' 500 and 501 get a single space rather than Nothing.
+            ' 551 and 552 get a single space rather than Nothing.
             GetName(Temp + 0) = " "  'A
             GetName(Temp + 1) = " "  'A
-            ' Temp goes from 500 to 600 for the expansion blocks. DIN16-1 takes 600 to 679,
-            ' DIN16-2 680 to 759, DOUT16-1 760 to 823, DOUT16-2 824 to 887, LA16-1 888 to 951 and
-            ' LA16-2 952 to 1015.
+            ' Temp goes from 551 to 651 for the expansion blocks. DIN16-1 takes 651 to 730,
+            ' DIN16-2 731 to 810, DOUT16-1 811 to 874, DOUT16-2 875 to 938, LA16-1 939 to 1002 and
+            ' LA16-2 1003 to 1066.
             Temp = Temp + 100
             For k = 1 To 16
                 'DIN16-1 Input Settings
@@ -1047,7 +1047,7 @@ Partial Module Initial_Value
             Next
             For k = 0 To 15
                 GetName(Temp + 10 + k) = "DIN16-1 Input " & k + 1 & " Label"  'A
-                GetName(Temp + 26 + k) = "DIN16-2 Output " & k + 1 & " Label"  'A
+                GetName(Temp + 26 + k) = "DIN16-2 Input " & k + 1 & " Label"  'A
                 GetName(Temp + 42 + k) = "DOUT16-1 Output " & k + 1 & " Label"  'A
                 GetName(Temp + 58 + k) = "DOUT16-2 Output " & k + 1 & " Label"  'A
                 GetName(Temp + 74 + k) = "LA16-1 LED " & k + 1 & " Label"  'A
