@@ -1598,8 +1598,8 @@ Partial Module Initial_Value
             Line_II = 535
             ' Word 535 is the last word of the table: 535*16 = 8560, and its bit 15 is index 8575,
             ' the upper bound of the array.
-            Define.GetActionName(Line_II * 16 + 0) = "主用MSC通信异"
-            Define.GetActionName(Line_II * 16 + 1) = "冗余MSC通信异"
+            Define.GetActionName(Line_II * 16 + 0) = "Main MSC Com Fail"
+            Define.GetActionName(Line_II * 16 + 1) = "Redundant MSC Com Fail"
             Define.GetActionName(Line_II * 16 + 2) = "Reserved"
             Define.GetActionName(Line_II * 16 + 3) = "Reserved"
             Define.GetActionName(Line_II * 16 + 4) = "Reserved"
