@@ -51,7 +51,6 @@ Public Class UserRights
         Dim systemFont As System.Drawing.Font = New System.Drawing.Font("宋体", "9", System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
         Me.Font = systemFont
 
-        Dim myFont As System.Drawing.Font = New System.Drawing.Font("Fixedsys", "9", System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
         Me.Refresh()
         Me.ResumeLayout()
     End Sub
