@@ -58,9 +58,9 @@ Partial Public Class Frm_Display_MC1
                     End If
                 Else
                     ' The check passes up to count 50, so a group holds at most 51 names. Once the
-                    ' current bit's group is full, Exit For skips the rest of this range for every
-                    ' group, not just that one.
-                    Exit For
+                    ' current bit's group is full, Continue For skips only this bit, so the other
+                    ' groups keep filling.
+                    Continue For
                 End If
             Next j
 
@@ -69,15 +69,15 @@ Partial Public Class Frm_Display_MC1
                 ''LCU报警及指示 2016-09-02添加
                 For j = 720 To 720 + 15
                     '有效实际报警及指示个数目小于50
-                    If ActionNum(ActionType(j)) <= 50 Then
+                    If ActionNum(2) <= 50 Then
                         If BitDataN(BitData(j \ 16), j Mod 16) Then
                             ' Names from 720 to 735 always go into group 2, the Warn list in
-                            ' ListBox4. Only the fullness check reads ActionType(j).
+                            ' ListBox4. ActionType(j) is not read here.
                             CurActionStr(2, ActionNum(2)) = GetActionName(j)
                             ActionNum(2) += 1
                         End If
                     Else
-                        Exit For
+                        Continue For
                     End If
                 Next j
             End If
@@ -91,7 +91,7 @@ Partial Public Class Frm_Display_MC1
                         ActionNum(ActionType(j)) += 1
                     End If
                 Else
-                    Exit For
+                    Continue For
                 End If
             Next j
 
@@ -109,7 +109,7 @@ Partial Public Class Frm_Display_MC1
                             ActionNum(ActionType(ActionIndex + j)) += 1
                         End If
                     Else
-                        Exit For
+                        Continue For
                     End If
                 Next j
             End If
@@ -125,7 +125,7 @@ Partial Public Class Frm_Display_MC1
                             ActionNum(ActionType(ActionIndex + j)) += 1
                         End If
                     Else
-                        Exit For
+                        Continue For
                     End If
                 Next j
             End If
@@ -143,15 +143,15 @@ Partial Public Class Frm_Display_MC1
                             ActionNum(ActionType(ActionIndex + j)) += 1
                         End If
                     Else
-                        Exit For
+                        Continue For
                     End If
                 Next j
             End If
 
-            ' Only the first 20 slots are compared. A list is cleared and refilled only when one
+            ' All 51 slots are compared. A list is cleared and refilled only when one
             ' of them differs from the previous pass, so an unchanged list keeps its items and
             ' selection.
-            For j = 0 To 19
+            For j = 0 To 50
                 '将动作Alarms 转为名字
                 If ActionStr(0, j) <> CurActionStr(0, j) Then
                     ListBox1.Items.Clear()
@@ -163,7 +163,7 @@ Partial Public Class Frm_Display_MC1
             Next j
 
             '将同声报警集合转为名字
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(1, j) <> CurActionStr(1, j) Then
                     ListBox2.Items.Clear()
                     For K = 1 To ActionNum(1)
@@ -173,7 +173,7 @@ Partial Public Class Frm_Display_MC1
                 End If
             Next j
             '将阻止报警集合转为名字                                         3.记忆Alarms变化为名字
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(3, j) <> CurActionStr(3, j) Then
                     ListBox3.Items.Clear()
                     For K = 1 To ActionNum(3)
@@ -184,7 +184,7 @@ Partial Public Class Frm_Display_MC1
             Next j
 
             '将警示报警集合转为名字                                         3.记忆Alarms变化为名字
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(2, j) <> CurActionStr(2, j) Then
                     ListBox4.Items.Clear()
                     For K = 1 To ActionNum(2)
@@ -195,7 +195,7 @@ Partial Public Class Frm_Display_MC1
             Next j
 
             '将状态指示集合转为名字                                         3.记忆Alarms变化为名字
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(4, j) <> CurActionStr(4, j) Then
                     ListBox5.Items.Clear()
                     For K = 1 To ActionNum(4)
@@ -205,7 +205,7 @@ Partial Public Class Frm_Display_MC1
                 End If
             Next j
             '将安全报警集合转为名字                                         3.记忆Alarms变化为名字
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(5, j) <> CurActionStr(5, j) Then
                     ListBox6.Items.Clear()
                     For K = 1 To ActionNum(5)
@@ -215,7 +215,7 @@ Partial Public Class Frm_Display_MC1
                 End If
             Next j
             '将(安全跳闸 _FATAL_SAFETY_TRIP)报警集合转为名字                                         3.记忆Alarms变化为名字
-            For j = 0 To 19
+            For j = 0 To 50
                 If ActionStr(6, j) <> CurActionStr(6, j) Then
                     ListBox7.Items.Clear()
                     For K = 1 To ActionNum(6)
