@@ -39,6 +39,34 @@ Public Class ConfigPagesTests
         Assert.Equal(CUShort(AscW("1") * 256 + AscW("S")), IndataConfig(1200))
     End Sub
 
+    ''' <summary>
+    ''' User 1's permissions and password live in the record at 1435, user 2's at 1574; a page edit
+    ''' must not reach the other user's record.
+    ''' </summary>
+    <Fact>
+    Public Sub ModulePage_KeepsEachUsersPermissionsAndPasswordInTheirOwnRecord()
+        ResetData()
+        IndataConfig(264 + 3) = 1234 ' the module password, shown below firmware 42
+        IndataConfig(1435) = 1111    ' user 1's password
+        OperatePower = 1
+        Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim permissions = Global.IXVAVIK.My.MyProject.Forms.FrmMain.操作权限ToolStripMenuItem
+        permissions.Checked = True
+        Using f As New Frm_Module
+            f.Show()
+            CType(Find(f, "User2_CB13"), CheckBox).Checked = True
+            CType(Find(f, "User1_CB15"), CheckBox).Checked = True
+            click.Invoke(Find(f, "password_lab1"), {EventArgs.Empty})
+            Find(f, "TextBox1").Text = "4321"
+            click.Invoke(Find(f, "password_lab1"), {EventArgs.Empty})
+            f.Close()
+        End Using
+        permissions.Checked = False
+        Assert.Equal({False, True}, {readLevel(1435, 88, 35), readLevel(1574, 88, 35)})
+        Assert.Equal({True, False}, {readLevel(1435, 88, 34), readLevel(1574, 88, 34)})
+        Assert.Equal({4321US, 1111US}, {IndataConfig(264 + 3), IndataConfig(1435)})
+    End Sub
+
     <Fact>
     Public Sub ModulePage_KeepsAPowerOnModeAboveZero()
         ResetData()
