@@ -322,7 +322,7 @@ Partial Class Frm_XB
         '
         'Panel1
         '
-        ' Anchored Left as well: with AutoSize off (Mono, FrmMain.4.vb) the page no longer grows to
+        ' Anchored Left as well: with AutoSize off (Mono, FrmMain.LoadAndPoll.vb) the page no longer grows to
         ' Panel1's width, and a Top-only anchor re-centres Panel1 at a negative X that AutoScroll can't reach.
         Me.Panel1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left
         Me.Panel1.Controls.Add(Me.GroupBox5)
