@@ -140,7 +140,7 @@ Module Define
     Public Qzk(511, 11) As Byte
     Public LCD_Buffer(87) As Byte
     Public Display_Str As Boolean = False
-    Public Display_Output_Costom As Boolean = False
+    Public Display_Output_Custom As Boolean = False
     Public LcdBackColor As New SolidBrush(Color.GreenYellow)
     Public LcdFontColor As New SolidBrush(Color.Black)
 
@@ -173,7 +173,7 @@ Module Define
         安全跳闸
         总数
     End Enum
-    Public ContorlType As UShort
+    Public ControllerType As UShort
     Public ActionType() As String
     Public SensorIndex As Byte
     Public InputIndex As Byte

@@ -81,18 +81,18 @@ Partial Public Class FrmMain
             End If
 
             ' When tools_bool is set, the left panel collapses to 22 px and its width is kept in
-            ' Panel1_With. Otherwise that saved width is restored.
+            ' Panel1_Width. Otherwise that saved width is restored.
             If tools_bool = True Then
                 Panel3.Visible = False
                 Splitter2.Visible = False
-                Panel1_With = Panel1.Width
+                Panel1_Width = Panel1.Width
                 Panel1.Width = 22
                 Panel2.Visible = True
                 Button2.Text = ">"
             Else
                 Button2.Text = "<"
                 Panel2.Visible = False
-                Panel1.Width = Panel1_With
+                Panel1.Width = Panel1_Width
                 Panel3.Visible = True
                 Splitter2.Visible = True
             End If
@@ -173,14 +173,14 @@ Partial Public Class FrmMain
             If tools_bool = True Then
                 Panel3.Visible = False
                 Splitter2.Visible = False
-                Panel1_With = Panel1.Width
+                Panel1_Width = Panel1.Width
                 Panel1.Width = 22
                 Panel2.Visible = True
                 Button2.Text = ">"
             Else
                 Button2.Text = "<"
                 Panel2.Visible = False
-                Panel1.Width = Panel1_With
+                Panel1.Width = Panel1_Width
                 Panel3.Visible = True
                 Splitter2.Visible = True
             End If

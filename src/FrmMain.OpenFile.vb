@@ -28,7 +28,7 @@ Partial Public Class FrmMain
         oOpenFileDialog.Filter = "config.hgm|*.hgm"
         If oOpenFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' Set before the Try and cleared on both the success path and the error path.
-            Define.Display_Output_Costom = True
+            Define.Display_Output_Custom = True
             FileName = oOpenFileDialog.FileName
             ToolStripTextBox4.Text = FileName
             ToolStripTextBox4.Visible = True
@@ -465,10 +465,10 @@ Partial Public Class FrmMain
                     MsgBox(Common.Info(ParaSet.info_Text.文件类型错误), MsgBoxStyle.Exclamation, Info(ParaSet.info_Text.提示))
                     FileClose(FileNumber)
                 End If
-                Define.Display_Output_Costom = False
+                Define.Display_Output_Custom = False
 
             Catch
-                Define.Display_Output_Costom = False
+                Define.Display_Output_Custom = False
                 MsgBox(Common.Info(ParaSet.info_Text.打开文件时出错), MsgBoxStyle.Exclamation, Info(ParaSet.info_Text.提示))
                 FileClose(FileNumber)
             End Try

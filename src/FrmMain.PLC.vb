@@ -25,7 +25,7 @@ Partial Public Class FrmMain
         If OpenFileDlg.ShowDialog(Me) = DialogResult.OK Then          '打开文件对话框
             ' This stays True only while the file is loaded. Both the normal path and the Catch
             ' reset it.
-            Display_Output_Costom = True
+            Display_Output_Custom = True
             '2.0:读入文件，并设置控制器型号、菜单项，并对PLC节的数据、结构 赋初值
             '-------------------------------------------------
             Dim OpenFileName As String = OpenFileDlg.FileName          '文件名
@@ -201,9 +201,9 @@ Partial Public Class FrmMain
                     MsgBox((Common.Info(ParaSet.info_Text.文件类型错误)), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
                     FileClose(fReadNum)
                 End If
-                Display_Output_Costom = False
+                Display_Output_Custom = False
             Catch
-                Display_Output_Costom = False
+                Display_Output_Custom = False
                 MsgBox((Common.Info(ParaSet.info_Text.打开文件时出错)), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
                 ' This releases the file number if the exception came while the file was open.
                 FileClose(fReadNum)

@@ -11,7 +11,7 @@ Partial Public Class FrmMain
     Private NetErr As Boolean = False ' NetErr=True:网络出错   NetErr=False:网络正常
     Private tools_bool As Boolean = False
 
-    Private Panel1_With As Integer = 194  '保持折叠之前的位置方便恢复
+    Private Panel1_Width As Integer = 194  '保持折叠之前的位置方便恢复
     Public fr As New Form
 
     Public Sub New()
@@ -98,7 +98,7 @@ Partial Public Class FrmMain
     Private Sub Splitter2_SplitterMoved(ByVal sender As Object, ByVal e As System.Windows.Forms.SplitterEventArgs) Handles Splitter2.SplitterMoved
 
         ' Keeps the width from a drag, so a later restore uses it.
-        Panel1_With = Panel1.Width
+        Panel1_Width = Panel1.Width
 
     End Sub
 
@@ -110,7 +110,7 @@ Partial Public Class FrmMain
             Panel3.Visible = False
             Splitter2.Visible = False
             ' Saves the current width before shrinking to 22, so expanding restores it.
-            Panel1_With = Panel1.Width
+            Panel1_Width = Panel1.Width
             Panel1.Width = 22
             Panel2.Visible = True
             Button2.Text = ">"
@@ -118,7 +118,7 @@ Partial Public Class FrmMain
         Else
             Button2.Text = "<"
             Panel2.Visible = False
-            Panel1.Width = Panel1_With
+            Panel1.Width = Panel1_Width
             Panel3.Visible = True
             Splitter2.Visible = True
         End If
@@ -130,13 +130,13 @@ Partial Public Class FrmMain
         If Panel3.Visible = True Then
             Panel3.Visible = False
             Splitter2.Visible = False
-            Panel1_With = Panel1.Width
+            Panel1_Width = Panel1.Width
             Panel1.Width = 22
             Panel2.Visible = True
 
         Else
             Panel2.Visible = True
-            Panel1.Width = Panel1_With
+            Panel1.Width = Panel1_Width
             Panel3.Visible = True
             Splitter2.Visible = True
         End If
@@ -146,7 +146,7 @@ Partial Public Class FrmMain
         ' Hovering while collapsed widens the panel without clearing tools_bool, so a click
         ' elsewhere can collapse it again.
         If tools_bool = True Then
-            Panel1.Width = Panel1_With
+            Panel1.Width = Panel1_Width
             Panel2.Visible = True
             Panel3.Visible = True
             Splitter2.Visible = True
@@ -160,7 +160,7 @@ Partial Public Class FrmMain
         If tools_bool = True And Panel3.Visible = True Then
             Panel3.Visible = False
             Splitter2.Visible = False
-            Panel1_With = Panel1.Width
+            Panel1_Width = Panel1.Width
             Panel1.Width = 22
             Panel2.Visible = True
         End If

@@ -24,7 +24,7 @@ Partial Public Class FrmMain
     Public Function GetPage(ByVal WebUrl As String) As String
         Dim strUrl As String = WebUrl
         Dim myWebClient As System.Net.HttpWebRequest
-        Dim myWebResponce As System.Net.HttpWebResponse = Nothing
+        Dim myWebResponse As System.Net.HttpWebResponse = Nothing
         Dim myuri As Uri = New Uri(strUrl)
         Dim myReader As System.IO.StreamReader = Nothing
         ' Lazy match up to the first .rar followed by a double quote, as in an href attribute; the
@@ -39,8 +39,8 @@ Partial Public Class FrmMain
             myWebClient = HttpWebRequest.Create(myuri)
             myWebClient.Method = "GET"
             myWebClient.KeepAlive = False
-            myWebResponce = myWebClient.GetResponse
-            myReader = New System.IO.StreamReader(myWebResponce.GetResponseStream, System.Text.Encoding.GetEncoding("GB2312"))
+            myWebResponse = myWebClient.GetResponse
+            myReader = New System.IO.StreamReader(myWebResponse.GetResponseStream, System.Text.Encoding.GetEncoding("GB2312"))
             '逐行读取信息
             While Not myReader.EndOfStream
                 actName = myReader.ReadLine  '读取HTML信息
@@ -60,7 +60,7 @@ Partial Public Class FrmMain
                 End If
             End While
             temp = actName
-            myWebResponce.Close()
+            myWebResponse.Close()
             NetErr = False
             Return temp
         Catch ex As Exception
@@ -70,7 +70,7 @@ Partial Public Class FrmMain
             Return actName
         Finally
             If myReader IsNot Nothing Then myReader.Close()
-            If myWebResponce IsNot Nothing Then myWebResponce.Close()
+            If myWebResponse IsNot Nothing Then myWebResponse.Close()
         End Try
 
     End Function
@@ -341,9 +341,9 @@ Partial Public Class FrmMain
                             End If
                         Case 233, 248, 263, 278, 293, 308, 323, 338, 353, 368, 526, 531, 536, 541, 546, 551, 556, 561, 566, 571, 576, 581, 586, 591, 596, 601, 606, 611, 616, 621, 626, 631, 636, 641, 646, 651, 656, 661, 666, 671, 676, 681
                             If InitValue(1) = 0 Then
-                                TEMP = GetName(i) & "=" & InputRanage_C(IndataConfig(i))
+                                TEMP = GetName(i) & "=" & InputRange_C(IndataConfig(i))
                             Else
-                                TEMP = GetName(i) & "=" & InputRanage_E(IndataConfig(i))
+                                TEMP = GetName(i) & "=" & InputRange_E(IndataConfig(i))
                             End If
                         Case 382, 386, 390, 394, 398, 402, 406, 410, 414, 418, 422, 426, 430, 434, 438, 685, 689, 693, 697, 701, 705, 709, 713, 717, 721, 725, 729, 733, 737, 741, 745, 749, 753, 757, 761, 765, 769, 773, 777, 781, 785, 789, 793, 797, 801, 805, 809, 813, 817, 821, 825, 829, 833, 837, 841, 845, 849, 853, 857, 861, 865, 869, 873, 877, 881, 885, 889, 893, 897, 901, 905, 909, 913, 917, 921, 925, 929, 933, 937 '调整开关量输入、输出的名称 配置文件必须重启系统
                             If InitValue(1) = 0 Then

@@ -100,12 +100,12 @@ Partial Class Frm_Input
             If Define.InitValue(1) = 0 Then
                 Fn_CB(k).Items.AddRange(IIf(Define.RealTimeData(109) >= 50, ParaSet.Input_50_C, ParaSet.Input_C))
                 Av_CB(k).Items.AddRange(ParaSet.InputAv_C)
-                Range_CB(k).Items.AddRange(ParaSet.InputRanage_C)
+                Range_CB(k).Items.AddRange(ParaSet.InputRange_C)
                 Act_CB(k).Items.AddRange(ParaSet.AlarmType_C)
             Else
                 Fn_CB(k).Items.AddRange(IIf(Define.RealTimeData(109) >= 50, ParaSet.Input_50_E, ParaSet.Input_E))
                 Av_CB(k).Items.AddRange(ParaSet.InputAv_E)
-                Range_CB(k).Items.AddRange(ParaSet.InputRanage_E)
+                Range_CB(k).Items.AddRange(ParaSet.InputRange_E)
                 Act_CB(k).Items.AddRange(ParaSet.AlarmType_E)
             End If
         Next

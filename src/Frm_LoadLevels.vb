@@ -3,7 +3,7 @@ Public Class Frm_LoadLevels
     ''' Power factor computed in kvar mode, rounded to 3 or 4 decimals. RadioButton_Process uses it
     ''' to seed TrackBar3 when switching to power-factor mode, so the operating point carries over.
     ''' </summary>
-    Private PFFolat As Single
+    Private PFFloat As Single
     ''' <summary>
     ''' Reactive setpoint in tenths of a percent of rated kvar (0-1000). In power-factor mode it is
     ''' derived from P and PF. WriteValue stores it at Start_Add + 54 in that mode, so slot +54
@@ -156,12 +156,12 @@ Public Class Frm_LoadLevels
                 PF = TrackBar2.Value * IndataConfig(Start_Add + 61) / 1000 / Math.Sqrt((TrackBar2.Value * IndataConfig(Start_Add + 61) / 1000) ^ 2 + (WuGong * TrackBar3.Value / 1000) ^ 2)
             End If
             Label22.Text = Format(TrackBar3.Value / 10, "###0.0") & "%(" & Format(WuGong * TrackBar3.Value / 1000, "###0.0") & "kvar " & Format(PF, "###0.00") & " lag)"
-            PFFolat = CInt(PF * 10000) / 10000
+            PFFloat = CInt(PF * 10000) / 10000
 
         ElseIf RadioButton4.Checked Then
             ' Takes the PF computed in kvar mode, so the same P and Q are kept after the switch.
             ' Example: PF 0.8 sets 800.
-            TrackBar3.Value = Math.Abs(PFFolat) * 1000
+            TrackBar3.Value = Math.Abs(PFFloat) * 1000
             RatedWuGong = IndataConfig(Start_Add + 62)
             YouGong = IndataConfig(Start_Add + 61)
             If TrackBar3.Value / 10 <> 0 Then
@@ -220,7 +220,7 @@ Public Class Frm_LoadLevels
             End If
             Label22.Text = Format(TrackBar3.Value / 10, "###0.0") & "%(" & Format(WuGong * TrackBar3.Value / 1000, "0.0") & "kvar " & Format(PF, "0.00") & " lag)"
             ' Rounded to four decimals here. The other handlers round to three.
-            PFFolat = CInt(PF * 10000) / 10000
+            PFFloat = CInt(PF * 10000) / 10000
         ElseIf RadioButton4.Checked Then
             Dim kvarPercent As Single
             RatedWuGong = IndataConfig(Start_Add + 62)
@@ -284,7 +284,7 @@ Public Class Frm_LoadLevels
             Label24.Text = Format(TrackBar2.Value / 10, "###0.0") & "%(" & Format(IndataConfig(Start_Add + 61) * TrackBar2.Value / 1000, "0.0") & "kW)"
             Label22.Text = Format(TrackBar3.Value / 10, "###0.0") & "%(" & Format(WuGong * TrackBar3.Value / 1000, "0.0") & "kvar " & Format(PF, "0.00") & " lag)"
             ' Rounded to three decimals.
-            PFFolat = CInt(PF * 1000) / 1000
+            PFFloat = CInt(PF * 1000) / 1000
         ElseIf RadioButton4.Checked Then
             If ((TrackBar2.Value * IndataConfig(Start_Add + 61)) ^ 2 / ((TrackBar3.Value / 100) ^ 2) - (TrackBar2.Value * IndataConfig(Start_Add + 61)) ^ 2 <> 0) And (TrackBar3.Value / 100 <> 0) Then
                 WuGong = Math.Sqrt(((TrackBar2.Value * IndataConfig(Start_Add + 61) / 1000) ^ 2 / (TrackBar3.Value / 1000) ^ 2) - (TrackBar2.Value * IndataConfig(Start_Add + 61) / 1000) ^ 2)
@@ -331,7 +331,7 @@ Public Class Frm_LoadLevels
                 PFValue = TrackBar2.Value * YouGong / 1000 / Math.Sqrt((TrackBar2.Value * YouGong / 1000) ^ 2 + (PF * TrackBar3.Value / 1000) ^ 2)
             End If
             Label22.Text = Format(TrackBar3.Value / 10, "###0.0") & "%(" & Format(PF * TrackBar3.Value / 1000, "0.0") & "kvar " & Format(PFValue, "0.00") & " lag)"
-            PFFolat = CInt(PFValue * 1000) / 1000
+            PFFloat = CInt(PFValue * 1000) / 1000
         ElseIf RadioButton4.Checked Then
             If ((TrackBar2.Value * YouGong) ^ 2 / ((TrackBar3.Value / 1000) ^ 2) - (TrackBar2.Value * YouGong) ^ 2 <> 0) And (TrackBar3.Value / 1000 <> 0) Then
                 PF = Math.Sqrt(((TrackBar2.Value * YouGong / 1000) ^ 2 / (TrackBar3.Value / 1000) ^ 2) - (TrackBar2.Value * YouGong / 1000) ^ 2)
@@ -381,7 +381,7 @@ Public Class Frm_LoadLevels
         End If
         Label22.Text = Format(TrackBar3.Value / 10, "###0.0") & "%(" & Format(YouGong * TrackBar3.Value / 1000, "0.0") & "kvar " & Format(WuGong, "0.00") & " lag)"
         ' Rounded to three decimals. Stays 0 when both P and Q are zero.
-        PFFolat = CInt(WuGong * 1000) / 1000
+        PFFloat = CInt(WuGong * 1000) / 1000
     End Sub
     Private Sub ReadValue()
         Try

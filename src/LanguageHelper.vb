@@ -20,7 +20,7 @@ Public Class LanguageHelper
             ' Apply the resources to the form and to all child controls
             Dim res As ComponentResourceManager = New ComponentResourceManager(frm.GetType())
             res.ApplyResources(frm, "$this")
-            ApplyResouce(frm, res)
+            ApplyResource(frm, res)
 
             Return True
         Catch ex As Exception
@@ -28,32 +28,32 @@ Public Class LanguageHelper
         End Try
     End Function
 
-    Private Shared Sub ApplyResouce(ByVal control As Control, ByVal res As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal control As Control, ByVal res As ComponentResourceManager)
         For Each ctl As Control In control.Controls
             res.ApplyResources(ctl, ctl.Name)
 
-            ApplyResouce(ctl, res)
+            ApplyResource(ctl, res)
 
             If (ctl.GetType Is GetType(ToolStrip)) Or ctl.GetType.IsSubclassOf(GetType(ToolStrip)) Then
                 ' The cast selects the ToolStrip overload; tool strip items are not in Controls,
                 ' so the control recursion never reaches them.
-                ApplyResouce(DirectCast(ctl, ToolStrip), res)
+                ApplyResource(DirectCast(ctl, ToolStrip), res)
             End If
 
         Next
     End Sub
 
-    Private Shared Sub ApplyResouce(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
         'try to load resources for the toolstrip items
         If toolstrip.Items.Count > 0 Then
             'apply the resources to the toolstrip items
             For Each tsi As ToolStripItem In toolstrip.Items
-                ApplyResouce(tsi, resources)
+                ApplyResource(tsi, resources)
             Next
         End If
     End Sub
 
-    Private Shared Sub ApplyResouce(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
         resources.ApplyResources(item, item.Name)
 
         ' Sub-items of menus and drop-down buttons are held in DropDownItems, not in the strip's
@@ -63,7 +63,7 @@ Public Class LanguageHelper
 
             If dropDownItem.DropDownItems.Count > 0 Then
                 For Each subItem As ToolStripItem In dropDownItem.DropDownItems
-                    ApplyResouce(subItem, resources)
+                    ApplyResource(subItem, resources)
                 Next
             End If
         End If

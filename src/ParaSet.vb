@@ -114,8 +114,8 @@ Module ParaSet
     Public SGWorkMode_E() As String = Numbered("SG Work Mode ", 8)
     Public EngineType_C() As String = Numbered("发动机类型", 8)
     Public EngineType_E() As String = Numbered("Engine Type ", 8)
-    Public InputRanage_C() As String = Numbered("有效范围", 8)
-    Public InputRanage_E() As String = Numbered("Active Range ", 8)
+    Public InputRange_C() As String = Numbered("有效范围", 8)
+    Public InputRange_E() As String = Numbered("Active Range ", 8)
 
     ''' <summary>Controller RS485 baud rate (word 643), the rates the PC side offers.</summary>
     Public Com_C() As String = {"2400", "4800", "9600", "19200"}
