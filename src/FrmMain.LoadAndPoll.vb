@@ -126,7 +126,7 @@ Partial Public Class FrmMain
                 Exit Sub
         End Select
 
-        AddHandler fr.Click, AddressOf Label1_Click
+        AddHandler fr.Click, AddressOf RefoldToolsPanel
         Label1.Text = TextStr
         If Tag_treeview < 1114112 Then
             Me.Text = InitValue(0) + " V" + Application.ProductVersion

@@ -213,10 +213,10 @@ Partial Public Class FrmMain
 
     ''' <summary>
     ''' Click on the PLC page: folds a tree panel opened by hover, as a click on any other page
-    ''' does (Label1_Click), and brings the PLC page to the front.
+    ''' does (RefoldToolsPanel), and brings the PLC page to the front.
     ''' </summary>
     Private Sub FrmPLC_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Label1_Click()
+        RefoldToolsPanel()
         CType(sender, Form).Activate()
     End Sub
 #End Region

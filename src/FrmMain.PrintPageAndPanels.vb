@@ -154,7 +154,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Public Sub Label1_Click() Handles Label1.Click, MenuStrip.Click, StatusStrip.Click, ToolStrip.Click
+    Public Sub RefoldToolsPanel() Handles Label1.Click, MenuStrip.Click, StatusStrip.Click, ToolStrip.Click
 
         ' Re-collapses only a panel opened by hover while the toolbar is still folded.
         If tools_bool = True And Panel3.Visible = True Then

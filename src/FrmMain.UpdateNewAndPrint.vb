@@ -78,7 +78,7 @@ Partial Public Class FrmMain
 
 
     '新建一个配置文件
-    Private Sub TALDAVEX6ToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TALDAVEX6DGMenuItem1.Click, TALDAVEX6DGMenuItem2.Click, TALDAVEX6BTBMenuItem1.Click, TALDAVEX6BTBMenuItem2.Click
+    Private Sub NewConfigMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TALDAVEX6DGMenuItem1.Click, TALDAVEX6DGMenuItem2.Click, TALDAVEX6BTBMenuItem1.Click, TALDAVEX6BTBMenuItem2.Click
         Dim Controller_text As String = ""
         ' Cancel leaves the current configuration untouched.
         If MsgBox(Info(ParaSet.info_Text.新建), vbQuestion + vbOKCancel, Info(ParaSet.info_Text.警告)) <> vbOK Then
@@ -135,10 +135,10 @@ Partial Public Class FrmMain
 
     Private Sub 打印PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印PToolStripMenuItem.Click
         Initial_Value.Fun_Name_init()
-        Call printButton_Click()
+        Call PrintConfig()
     End Sub
     '打印
-    Private Sub printButton_Click()
+    Private Sub PrintConfig()
         Dim num As Integer
         Dim TEMP As String = ""
         Dim i, j As Integer

@@ -111,7 +111,7 @@ Partial Public Class Frm_Display_Data
     ''' Turns off the refresh timer that Load turns on as its last step, so Tick is no longer raised
     ''' once the screen closes. Keep the two in pairs if either one moves.
     ''' </summary>
-    Private Sub Frm_IXVAVIK_Data_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Frm_Display_Data_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         TmrDisplay.Enabled = False
 

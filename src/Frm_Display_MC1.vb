@@ -84,7 +84,7 @@ Partial Public Class Frm_Display_MC1
     ''' <summary>
     ''' The Handles clause, not the method name, ties this handler to this form's FormClosed event.
     ''' </summary>
-    Private Sub Frm_IXVAVIK_IO_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Display_MC1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Stopping the refresh on close keeps ticks from updating the controls of a form that is
         ' gone. Reopening the form restarts it in the Load handler.
         TmrDisplay.Enabled = False
@@ -94,7 +94,7 @@ Partial Public Class Frm_Display_MC1
     ''' The Handles clause binds this handler to this form's Load event, whatever the method is
     ''' called.
     ''' </summary>
-    Private Sub Frm_IXVAVIK_IO_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_Display_MC1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Starting values are set on every load, before any refresh runs.
         Initial_Value.HGM_Action_Init()
         ' Alarm names are filled here so the alarm lists have names to show once the refresh

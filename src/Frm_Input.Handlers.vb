@@ -47,7 +47,7 @@ Partial Class Frm_Input
     ''' <summary>
     ''' Slider values are tenths of a second, shown with one decimal. Example: 15 shows as "1.5s".
     ''' </summary>
-    Private Sub TrackBarNum_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged, TrackBar6.ValueChanged, TrackBar5.ValueChanged, TrackBar4.ValueChanged, TrackBar3.ValueChanged, TrackBar2.ValueChanged, TrackBar9.ValueChanged, TrackBar8.ValueChanged, TrackBar7.ValueChanged
+    Private Sub TrackBarNum_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged, TrackBar6.ValueChanged, TrackBar5.ValueChanged, TrackBar4.ValueChanged, TrackBar3.ValueChanged, TrackBar2.ValueChanged, TrackBar9.ValueChanged, TrackBar8.ValueChanged, TrackBar7.ValueChanged
         Dim str_input As TrackBar
         str_input = CType(sender, TrackBar)
         ' Dispatch is by control name, so renaming a slider stops its label updating.

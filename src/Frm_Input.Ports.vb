@@ -158,7 +158,7 @@ Partial Class Frm_Input
                 Range_CB(k).SelectedIndex = IndataConfig(PortAddr(k) + 2)
                 Act_CB(k).SelectedIndex = IndataConfig(PortAddr(k) + 3)
                 Delay_TB(k).Value = IndataConfig(PortAddr(k) + 4)
-                TrackBarNum_Scroll(Delay_TB(k), Nothing)
+                TrackBarNum_ValueChanged(Delay_TB(k), Nothing)
 
                 ' 空字符串显示灰色的“输入显示内容”，WriteValue 把它当作空串写回。
                 str = Config_string_define_CN(StrSlot(StrIndex(k)))

@@ -2,7 +2,7 @@ Partial Public Class Frm_Module
     Inherits System.Windows.Forms.Form
 
 #Region "页面字体配置"
-    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles password_lab1.Click, password_lab3.Click, password_lab2.Click
+    Private Sub PasswordEye_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles password_lab1.Click, password_lab3.Click, password_lab2.Click
         Dim lab As Label = sender
         ' Level 0 means no login yet. Cancelling the prompt leaves the field unchanged.
         If OperatePower = 0 Then

@@ -178,7 +178,7 @@ Public Class Frm_Output_Exp
     ''' Fills the lists and loads values, and is called only from Timer1_Tick since it has no
     ''' Handles clause. AddRange appends items, so a second call would duplicate every list.
     ''' </summary>
-    Private Sub Frm_Output_Exp_Resize()
+    Private Sub FillListsAndRead()
         ' Index i in these three arrays is channel i+1. The arrays must stay in the same order
         ' here, in ReadValue and in WriteValue.
         Dim Status_CB() As ComboBox = {ComboBox1, ComboBox3, ComboBox5, ComboBox7, ComboBox9, ComboBox11, ComboBox13, ComboBox15, ComboBox17, ComboBox19, ComboBox21, ComboBox23, ComboBox25, ComboBox27, ComboBox29, ComboBox31}
@@ -439,7 +439,7 @@ Public Class Frm_Output_Exp
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Turned off first so that this work runs exactly once.
         Timer1.Enabled = False
-        Frm_Output_Exp_Resize()
+        FillListsAndRead()
     End Sub
 
 
