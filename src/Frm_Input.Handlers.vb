@@ -356,12 +356,12 @@ Partial Class Frm_Input
     Private Sub JC_ITEM(ByRef ComBox1 As ComboBox, ByVal Num_copy As Byte)
         Dim LoopCount1 As Byte = 0
         Dim Input_Num_CH As Byte
-        Dim Numitme As UInteger
+        Dim usedIndex As UInteger
         Dim j As Integer
         ' LoopCount1 advances with j, so it always equals the slot being checked.
         For j = 0 To selectindex.Length - 1
-            Numitme = selectindex(j)
-            If ComBox1.SelectedIndex = Numitme And Num_copy <> LoopCount1 Then
+            usedIndex = selectindex(j)
+            If ComBox1.SelectedIndex = usedIndex And Num_copy <> LoopCount1 Then
                 ' Indexes 0 and 1 may repeat on any number of ports; only indexes above 1 must be
                 ' unique.
                 If (ComBox1.SelectedIndex > 1) Then
