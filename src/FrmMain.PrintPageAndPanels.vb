@@ -41,9 +41,9 @@ Partial Public Class FrmMain
         If (InitValue(0) = "IXVAVIK") Then
             ' Rounds up with -Int(-x) against a fixed 1000 lines (40 below), not the file length.
             ' Example: 1000 / 96 = 10.4, giving 11 pages.
-            totalPages = -Int(Val(-1000) / linesPerPage)
+            totalPages = -Int(-1000 / linesPerPage)
         Else
-            totalPages = -Int(Val(-40) / linesPerPage)
+            totalPages = -Int(-40 / linesPerPage)
         End If
 
         PageNum = PageNum + 1

@@ -22,10 +22,9 @@ Partial Public Class FrmMain
     ''' found; sets NetErr.
     ''' </summary>
     Public Function GetPage(ByVal WebUrl As String) As String
-        Dim strUrl As String = WebUrl
         Dim myWebClient As System.Net.HttpWebRequest
         Dim myWebResponse As System.Net.HttpWebResponse = Nothing
-        Dim myuri As Uri = New Uri(strUrl)
+        Dim myuri As Uri = New Uri(WebUrl)
         Dim myReader As System.IO.StreamReader = Nothing
         ' Lazy match up to the first .rar followed by a double quote, as in an href attribute; the
         ' dots in the pattern match any character, so the literal ".rar" plus quote is checked
@@ -34,7 +33,6 @@ Partial Public Class FrmMain
         Dim pattern1 As String = "soft/shuomingshu/IXVAVIK"
         Dim MyRegex As Regex = New Regex((pattern), RegexOptions.Multiline)
         Dim actName As String = ""
-        Dim temp As String
         Try
             myWebClient = HttpWebRequest.Create(myuri)
             myWebClient.Method = "GET"
@@ -59,10 +57,9 @@ Partial Public Class FrmMain
                     actName = ""
                 End If
             End While
-            temp = actName
             myWebResponse.Close()
             NetErr = False
-            Return temp
+            Return actName
         Catch ex As Exception
             ' NetErr lets callers tell a failed request from a page with no link, since both can
             ' return an empty string.

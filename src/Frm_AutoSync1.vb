@@ -214,8 +214,8 @@ Public Class Frm_AutoSync1
             Me.ComboBox4.SelectedIndex = Define.IndataConfig(Start_Add + 39)
             ' Any nonzero value reads as checked. WriteValue stores 1 for checked, so a stored 2
             ' comes back as 1 after one read and write.
-            Me.CheckBox1.Checked = IIf(Define.IndataConfig(Start_Add + 9) = 0, False, True)
-            Me.CheckBox2.Checked = IIf(Define.IndataConfig(Start_Add + 17) = 0, False, True)
+            Me.CheckBox1.Checked = (Define.IndataConfig(Start_Add + 9) <> 0)
+            Me.CheckBox2.Checked = (Define.IndataConfig(Start_Add + 17) <> 0)
 
             ' For the 88 entries the third argument equals the table slot minus 1067. For example,
             ' 13 goes with slot 1080 (ComboBox5), 18 with 1085 (ComboBox6), and 14 to 22 with the

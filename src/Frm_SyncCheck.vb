@@ -302,10 +302,9 @@ Partial Public Class Frm_SyncCheck
             IndataConfig(Start_Add + 3) = MyControl4.CTrackValue
             IndataConfig(Start_Add + 4) = MyControl5.CTrackValue
             IndataConfig(Start_Add + 44) = MyControl6.CTrackValue
-            ' The cast reads ComboBox.SelectedIndex itself, not a Shadows member of MyCombobox.
             ' The value stored is the zero-based list position, so the list order must match the
             ' action codes, and it is -1 when nothing is selected.
-            IndataConfig(Start_Add + 45) = DirectCast(ComboBox1, ComboBox).SelectedIndex
+            IndataConfig(Start_Add + 45) = ComboBox1.SelectedIndex
 
             ' Or evaluates all three terms. This block runs when RealTimeData(109) is at least 67,
             ' or whenever either error flag is set, whatever that reading is.
