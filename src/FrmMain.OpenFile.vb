@@ -14,7 +14,6 @@ Partial Public Class FrmMain
         ' i is the target slot in the flat IXVAVIK layout and j counts skipped header lines. Both are
         ' UInt16, so a count past 65535 throws and ends in the Catch.
         Dim i, j As UInt16
-        Dim ReadLen As UInt16
         Dim tempValue As Integer
         Dim ReadLogLen As UInt16
         Dim oOpenFileDialog As New OpenFileDialog()
@@ -24,7 +23,6 @@ Partial Public Class FrmMain
         i = 0 : j = 0 : StrNowLine = ""
 
         ReadLogLen = 0
-        ReadLen = 0
         oOpenFileDialog.Filter = "config.hgm|*.hgm"
         If oOpenFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' Set before the Try and cleared on both the success path and the error path.

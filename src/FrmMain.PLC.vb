@@ -11,11 +11,8 @@ Partial Public Class FrmMain
     Private Sub PlcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlcToolStripMenuItem.Click
         Dim Version As Double                       '读入文件的版本号
         Dim fReadNum As Integer                     '读文件时的文件号
-        Dim Fout As UInt16                          '从文件中读入的 值
         Dim StrIn As String = ""                    '从文件中读入的 文本
-        Dim Fint As UInt16 = 0                      '从文件中读入数据的起始地址
         Dim StrTemp As String = ""                  '临时用于转换的 文本
-        Dim Mode As UInt16 = 0                      '读入模式：0：读入控制器型号；1：读入 TALDAVEX 数据
         Dim FileIndex As UInt16 = 0                 '读入文件的记数
         '1.0:显示 打开文件 对话框
         '-------------------------------------------------

@@ -167,10 +167,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub 另存为ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 另存为ToolStripMenuItem.Click
-        Dim red As Integer = 0
-        Dim fail As Integer = 0
         Dim FileTrans As New SaveFileDialog()
-        red = 0 : fail = 0
         With FileTrans
             .FileName = ""
             .Filter = "config.hgm|*.hgm"

@@ -6,8 +6,6 @@ Partial Public Class Frm_Display_Data
     '/// 显示定时器的响应函数
     '/// </summary>
     Private Sub TmrDisplay_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TmrDisplay.Tick
-        Dim SecondMixTab As Byte
-        SecondMixTab = 0
 
         ' On a link fault every lamp gets its unlit image and every output button is disabled, so
         ' no old state stays lit and no output can be toggled from stale data.

@@ -20,7 +20,6 @@ Partial Public Class Frm_Display_MC1
         Dim ActionNum(7) As Byte
         Dim j, K As UInt16
         Dim ActionIndex As Integer = 0
-        Dim ItemCount(575) As String
 
         ' On a comm error, the lists and headings are hidden and only the broken-link line shows.
         ' The lists keep their old items, and ActionStr is not updated, so the first good pass

@@ -2,7 +2,6 @@ Public Class InPW
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         Dim WriteStr As String = ""
         Dim MnCode As String = "ZZGEN"
-        Dim strMpasswd As String
         If PasswordTextBox.Text.Length > 0 Then
             WriteStr = Trim(PasswordTextBox.Text)
         End If
