@@ -85,7 +85,7 @@ Public Class Frm_AutoSync1
         Linguister()
         LoadData()
         ' &H227 is 551, so Start_Add + 6 is slot 557 and Start_Add + 39 is slot 590.
-        Start_Add = &H227
+        Start_Add = IXVAVIK_PY8
         ' Setting SelectedIndex inside ReadValue raises the SelectedIndexChanged handlers, so this
         ' call also sets which rows and editors are visible.
         ReadValue()

@@ -12,7 +12,7 @@ Public Class Frm_DefXY
     Dim Arr_XY_Str(999) As String
 
     Dim CurID As Integer = -1
-    Dim Start_Add As Integer = 1713 ' XY 信号重定义起始地址
+    Dim Start_Add As Integer = IXVAVIK_DATA_END1 ' XY 信号重定义起始地址
 
     Private Sub Frm_DefXY_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         ' Flag 1 reloads from the config and flag 2 saves to it. It is reset to 0 so a later

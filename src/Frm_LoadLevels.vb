@@ -36,7 +36,7 @@ Public Class Frm_LoadLevels
         Linguister()
         ' Must be set before the calls below, since every IndataConfig and ModConfig index on this
         ' page is relative to it.
-        Start_Add = 551
+        Start_Add = IXVAVIK_PY8
         Timer1.Enabled = True
         GroupBox8.Visible = True
         GroupBox7.Visible = True

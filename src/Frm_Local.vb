@@ -4,7 +4,7 @@ Public Class Frm_Local
     ''' Offsets from here: +0 control mode, +1 CheckBox1, +2 engine type, +3 start delay, +4 stop
     ''' delay.
     ''' </summary>
-    Private Start_Add As Integer = 290
+    Private Start_Add As Integer = IXVAVIK_PY5_1
 #Region "初始化及其他"
 
     ''' <summary>

@@ -142,7 +142,7 @@ Partial Public Class Frm_Module
     ''' Unlike the two constants above, this is an ordinary instance field. Every new window starts
     ''' at 264, and any change to it lasts only for the life of that window.
     ''' </summary>
-    Private Start_Add As Integer = 264
+    Private Start_Add As Integer = IXVAVIK_PY5
 
     ''' <summary>
     ''' InitializeComponent creates and lays out every control declared above. Code that reads or

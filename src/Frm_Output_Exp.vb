@@ -42,9 +42,9 @@ Public Class Frm_Output_Exp
     Private Sub Frm_Output_Exp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Define.Display_Str = False
         If Define.Output_Frm_Num < 20 Then                  '继电器
-            Output_Addr = 491
+            Output_Addr = IXVAVIK_PY7
         ElseIf Define.Output_Frm_Num = 21 Then              '液晶
-            Output_Addr = 811
+            Output_Addr = IXVAVIK_PY11
             ' Each row label names a group of three numbers per channel.
             T1.Text = "T(5-7)"
             T2.Text = "T(8-10)"
@@ -63,7 +63,7 @@ Public Class Frm_Output_Exp
             T15.Text = "T(47-49)"
             T16.Text = "T(50-52)"
         ElseIf Define.Output_Frm_Num = 41 Then              '8路
-            Output_Addr = 875
+            Output_Addr = IXVAVIK_PY12
             T1.Text = "T(5-7)"
             T2.Text = "T(8-10)"
             T3.Text = "T(11-13)"
@@ -81,7 +81,7 @@ Public Class Frm_Output_Exp
             T15.Text = "T(47-49)"
             T16.Text = "T(50-52)"
         ElseIf Define.Output_Frm_Num = 61 Then              'LED
-            Output_Addr = 939
+            Output_Addr = IXVAVIK_PY13
             Print_Label_Button.Visible = True
             If Define.InitValue(1) = 0 Then
                 GroupBox2.Text = "模块灯输出设置"
@@ -126,7 +126,7 @@ Public Class Frm_Output_Exp
             ' Panel2 holds the light-mode boxes, so they appear only for the two LED blocks.
             Panel2.Visible = True
         ElseIf Define.Output_Frm_Num = 81 Then              'LED
-            Output_Addr = 1003
+            Output_Addr = IXVAVIK_PY14
             Print_Label_Button.Visible = True
             If Define.InitValue(1) = 0 Then
                 GroupBox2.Text = "模块灯输出设置"
@@ -188,13 +188,13 @@ Public Class Frm_Output_Exp
         ' Lets pending messages, such as painting, run before the slow list filling.
         Application.DoEvents()      '响应其他事件
         If Define.Output_Frm_Num < 20 Then                      '继电器
-            Output_Addr = 491
+            Output_Addr = IXVAVIK_PY7
         ElseIf Define.Output_Frm_Num = 21 Then
-            Output_Addr = 811
+            Output_Addr = IXVAVIK_PY11
         ElseIf Define.Output_Frm_Num = 41 Then                  '8口继电器
-            Output_Addr = 875
+            Output_Addr = IXVAVIK_PY12
         ElseIf Define.Output_Frm_Num = 61 Then                  'LED
-            Output_Addr = 939
+            Output_Addr = IXVAVIK_PY13
             Print_Label_Button.Visible = True
             If Define.InitValue(1) = 0 Then
                 For Each cb As ComboBox In Tel_CB
@@ -210,7 +210,7 @@ Public Class Frm_Output_Exp
             End If
             Panel2.Visible = True
         ElseIf Define.Output_Frm_Num = 81 Then                  'LED
-            Output_Addr = 1003
+            Output_Addr = IXVAVIK_PY14
             Print_Label_Button.Visible = True
             If Define.InitValue(1) = 0 Then
                 For Each cb As ComboBox In Tel_CB

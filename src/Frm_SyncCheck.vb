@@ -129,7 +129,7 @@ Partial Public Class Frm_SyncCheck
 
     Private Sub Frm_SyncCheck_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' 同步设置区 &H2000 = IndataConfig(551)，用户权限表的 Sync 段 55 与它逐字对应。
-        Start_Add = 551
+        Start_Add = IXVAVIK_PY8
         ' 母排2-5上的16台发电机，下标 i 即 1137/1139/1141/1143 的位 i。
         CB2 = New CheckBox() {CheckBox21, CheckBox22, CheckBox23, CheckBox24, CheckBox25, CheckBox26, CheckBox27, CheckBox28, CheckBox29, CheckBox30, CheckBox31, CheckBox32, CheckBox33, CheckBox34, CheckBox35, CheckBox36}
         CB3 = New CheckBox() {CheckBox57, CheckBox58, CheckBox59, CheckBox60, CheckBox61, CheckBox62, CheckBox63, CheckBox64, CheckBox65, CheckBox66, CheckBox67, CheckBox68, CheckBox69, CheckBox70, CheckBox71, CheckBox72}
