@@ -1,4 +1,4 @@
-' Talking to the controller (issue 5). These run against the controller stand-in on the pty pair
+' Talking to the controller. These run against the controller stand-in on the pty pair
 ' that stubs/controller.sh starts: the program's end is /dev/ttyUSB90 (MONO_CONFIG from the script).
 <Collection("Define globals")>
 Public Class CommTests

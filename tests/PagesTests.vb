@@ -1,5 +1,5 @@
 ''' <summary>
-''' The log page and the PLC cells (issue 11). The log tests run against the controller stand-in on
+''' The log page and the PLC cells. The log tests run against the controller stand-in on
 ''' the pty pair that stubs/controller.sh starts (the program's end is /dev/ttyUSB90).
 ''' </summary>
 <Collection("Define globals")>
