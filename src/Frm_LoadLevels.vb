@@ -109,26 +109,26 @@ Public Class Frm_LoadLevels
     ''' kvar, +52 the active setpoint and +54 the reactive setpoint, both in tenths of a percent.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim PF1 As Single = ModConfig(Start_Add + 62)
-        Dim P1 As UInt16 = ModConfig(Start_Add + 61)
-        Dim WuGong As UInt16 = ModConfig(Start_Add + 52)
-        Dim YouGong As UInt16 = ModConfig(Start_Add + 54)
+        Dim ratedKvar As Single = ModConfig(Start_Add + 62)
+        Dim ratedKw As UInt16 = ModConfig(Start_Add + 61)
+        Dim activeSetpoint As UInt16 = ModConfig(Start_Add + 52)
+        Dim reactiveSetpoint As UInt16 = ModConfig(Start_Add + 54)
         Dim PF As Single
         ' PF stays 0 when both P and Q are zero, which avoids 0/0. Example: rated 2000 kW at 400
         ' gives 800 kW, and rated 1000 kvar at 600 gives 600 kvar, so PF = 800 / sqrt(800² + 600²)
         ' = 0.80.
-        If (P1 * (WuGong / 10) <> 0) Or (PF1 * (YouGong / 10) <> 0) Then
-            PF = (WuGong / 10) * P1 / 100 / Math.Sqrt((WuGong / 10 * P1 / 100) ^ 2 + (PF1 * YouGong / 1000) ^ 2)
+        If (ratedKw * (activeSetpoint / 10) <> 0) Or (ratedKvar * (reactiveSetpoint / 10) <> 0) Then
+            PF = (activeSetpoint / 10) * ratedKw / 100 / Math.Sqrt((activeSetpoint / 10 * ratedKw / 100) ^ 2 + (ratedKvar * reactiveSetpoint / 1000) ^ 2)
         End If
         If RadioButton3.Checked Then
-            Label20.Text = Format(YouGong / 10, "###0.0") & "%(" & Format(PF1 * YouGong / 1000, "0.0") & "kvar " & Format(PF, "0.00") & " lag)"
+            Label20.Text = Format(reactiveSetpoint / 10, "###0.0") & "%(" & Format(ratedKvar * reactiveSetpoint / 1000, "0.0") & "kvar " & Format(PF, "0.00") & " lag)"
         Else
-            Label20.Text = Format(PF, "0.00") & " lag (" & Format(PF1 * YouGong / 1000, "0.0") & "kvar " & Format(YouGong / 10, "###0.0") & "%)"
+            Label20.Text = Format(PF, "0.00") & " lag (" & Format(ratedKvar * reactiveSetpoint / 1000, "0.0") & "kvar " & Format(reactiveSetpoint / 10, "###0.0") & "%)"
         End If
         ' Tenths of a percent times rated kW / 1000. Example: 455 with 2000 kW shows
         ' "45.5%(910.0kW)".
-        Label16.Text = Format(ModConfig(Start_Add + 40) / 10, "###0.0") & "%(" & Format(Val(P1) * ModConfig(Start_Add + 40) / 1000, "###0.0") & "kW)"
-        Label19.Text = Format(Cint16(WuGong) / 10, "###0.0") & "%(" & Format(P1 * Cint16(WuGong) / 1000, "###0.0") & " kW)"
+        Label16.Text = Format(ModConfig(Start_Add + 40) / 10, "###0.0") & "%(" & Format(Val(ratedKw) * ModConfig(Start_Add + 40) / 1000, "###0.0") & "kW)"
+        Label19.Text = Format(Cint16(activeSetpoint) / 10, "###0.0") & "%(" & Format(ratedKw * Cint16(activeSetpoint) / 1000, "###0.0") & " kW)"
     End Sub
     Private Sub TrackBar1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged
         ' Same scaling as Label16, using the configured rated kW at Start_Add + 61.
