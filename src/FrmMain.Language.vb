@@ -80,9 +80,9 @@ Partial Public Class FrmMain
 
             End If
 
-            ' When tools_bool is set, the left panel collapses to 22 px and its width is kept in
+            ' When toolsFolded is set, the left panel collapses to 22 px and its width is kept in
             ' Panel1_Width. Otherwise that saved width is restored.
-            If tools_bool = True Then
+            If toolsFolded = True Then
                 Panel3.Visible = False
                 Splitter2.Visible = False
                 Panel1_Width = Panel1.Width
@@ -170,7 +170,7 @@ Partial Public Class FrmMain
             End If
 
 
-            If tools_bool = True Then
+            If toolsFolded = True Then
                 Panel3.Visible = False
                 Splitter2.Visible = False
                 Panel1_Width = Panel1.Width

@@ -9,7 +9,7 @@ Partial Public Class FrmMain
 
     Private LFlag As Boolean = False ' LFlag=FALSE:标准界面   LFlag=True:工程师界面 
     Private NetErr As Boolean = False ' NetErr=True:网络出错   NetErr=False:网络正常
-    Private tools_bool As Boolean = False
+    Private toolsFolded As Boolean = False
 
     Private Panel1_Width As Integer = 194  '保持折叠之前的位置方便恢复
     Public fr As New Form
@@ -106,7 +106,7 @@ Partial Public Class FrmMain
     '折叠工具栏代码
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        If tools_bool = False Then
+        If toolsFolded = False Then
             Panel3.Visible = False
             Splitter2.Visible = False
             ' Saves the current width before shrinking to 22, so expanding restores it.
@@ -122,7 +122,7 @@ Partial Public Class FrmMain
             Panel3.Visible = True
             Splitter2.Visible = True
         End If
-        tools_bool = Not tools_bool
+        toolsFolded = Not toolsFolded
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -143,9 +143,9 @@ Partial Public Class FrmMain
 
     End Sub
     Private Sub Button3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.MouseEnter
-        ' Hovering while collapsed widens the panel without clearing tools_bool, so a click
+        ' Hovering while collapsed widens the panel without clearing toolsFolded, so a click
         ' elsewhere can collapse it again.
-        If tools_bool = True Then
+        If toolsFolded = True Then
             Panel1.Width = Panel1_Width
             Panel2.Visible = True
             Panel3.Visible = True
@@ -157,7 +157,7 @@ Partial Public Class FrmMain
     Public Sub RefoldToolsPanel() Handles Label1.Click, MenuStrip.Click, StatusStrip.Click, ToolStrip.Click
 
         ' Re-collapses only a panel opened by hover while the toolbar is still folded.
-        If tools_bool = True And Panel3.Visible = True Then
+        If toolsFolded = True And Panel3.Visible = True Then
             Panel3.Visible = False
             Splitter2.Visible = False
             Panel1_Width = Panel1.Width
