@@ -67,6 +67,22 @@ Public Class ConfigPagesTests
         Assert.Equal({4321US, 1111US}, {IndataConfig(264 + 3), IndataConfig(1435)})
     End Sub
 
+    ''' <summary>In power-factor mode the page's Set button sends the power factor its slider shows.</summary>
+    <Fact>
+    Public Sub LoadLevelsPage_SendsThePowerFactorOnItsSlider()
+        ResetData()
+        Using f As New Frm_LoadLevels
+            f.Show()
+            CType(Find(f, "RadioButton4"), RadioButton).PerformClick()
+            CType(Find(f, "TrackBar3"), TrackBar).Value = 800
+            CType(Find(f, "Button4"), Button).PerformClick()
+        End Using
+        Assert.Equal({1US, 800US}, JZDataBuf)
+        Assert.Equal(8245, CInt(ComCmd.WriteJZData))
+        ComCmd.WriteJZData = 0
+        WorkNum = 0
+    End Sub
+
     <Fact>
     Public Sub ModulePage_KeepsAPowerOnModeAboveZero()
         ResetData()

@@ -57,6 +57,20 @@ Public Class MonitorPagesTests
     End Sub
 
     <Fact>
+    Public Sub DataPage_HidesTheExtraOutputButtonsWhenTheVersionDropsBelow50()
+        ResetData()
+        RealTimeData(109) = 67
+        ModConfig(492) = &H50 ' output 1 has an on/off pair
+        Using f As New Frm_Display_Data
+            f.Show()
+            Dim pair As Control = Find(f, "Button16")
+            Assert.True(TickUntil(Function() pair.Visible))
+            RealTimeData(109) = 40
+            Assert.True(TickUntil(Function() Not pair.Visible))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DataPage_RemoteButtonQueuesTheCoilItsNumberNames()
         ResetData()
         RealTimeData(109) = 67
