@@ -470,7 +470,7 @@ Partial Public Class FrmMain
                 ToolStripButton8.Enabled = True
                 写入配置WToolStripMenuItem.Enabled = True
             End If
-            If ControllerType = 6000 Then
+            If ControllerType = TALDAVEX6DGNum Then
                 With Me.ToolStripStatusLabel6
                     ' Only the first matching flag is shown, in this order: trip stop, safety
                     ' stop, open alarm, safety trip, lock alarm, warning. If none matches, the

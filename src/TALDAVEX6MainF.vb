@@ -1037,9 +1037,9 @@ Module TALDAVEX6MainF
                 ' &H1770 is 6000. Both branches set ControllerType to 6000.
                 tempflag1 = (InData(0) = &H1770)
                 If tempflag1 Then
-                    ControllerType = 6000
+                    ControllerType = TALDAVEX6DGNum
                 Else
-                    ControllerType = 6000 '不是6000全部为6000
+                    ControllerType = TALDAVEX6DGNum '不是6000全部为6000
                 End If
                 ' RealTimeData(n) mirrors module register 64 + n (see the 901-word read from 64 in
                 ' step 3). InData(1) from the read at &HAC is register &HAD = 64 + 109, and
@@ -1085,7 +1085,7 @@ Module TALDAVEX6MainF
                     End If
                 Else
                     '6000读取实时和突变地址
-                    If ControllerType = 6000 Then
+                    If ControllerType = TALDAVEX6DGNum Then
                         If Not ReadWriteData(ModAddr, &H3, &H0, 901, 0) Then
                             WorkNum = 0
                             Exit Sub
@@ -1111,7 +1111,7 @@ Module TALDAVEX6MainF
                              &H110300, &H110400, &H110001, _
                              &H110500
                             '实时数据
-                            If Not (ControllerType = 6000) Then Exit Select
+                            If Not (ControllerType = TALDAVEX6DGNum) Then Exit Select
                             ' This read starts at register 64, so RealTimeData(n) holds register
                             ' 64 + n.
                             If Not ReadWriteData(ModAddr, &H3, 64, 901, 0) Then
@@ -1122,7 +1122,7 @@ Module TALDAVEX6MainF
                                 RealTimeData(r) = InData(r)
                             Next
                         Case &H121000 '记录
-                            If ControllerType = 6000 Then
+                            If ControllerType = TALDAVEX6DGNum Then
                                 If Not ReadWriteData(ModAddr, &H3, 64, 901, 0) Then
                                     WorkNum = 0
                                     Exit Sub
@@ -1141,7 +1141,7 @@ Module TALDAVEX6MainF
 
 
                         Case &H120000
-                            If Not (ControllerType = 6000) Then Exit Select
+                            If Not (ControllerType = TALDAVEX6DGNum) Then Exit Select
                             If Not ReadWriteData(ModAddr, &H3, 64, 901, 0) Then
                                 WorkNum = 0
                                 Exit Sub
@@ -1152,7 +1152,7 @@ Module TALDAVEX6MainF
                         Case &H10A000, &H10A100, &H10A200, _
                              &H10A300, &H10A400
                             '配置
-                            If Not (ControllerType = 6000) Then Exit Select
+                            If Not (ControllerType = TALDAVEX6DGNum) Then Exit Select
                             If Not ReadWriteData(ModAddr, &H3, 64, 901, 0) Then
                                 WorkNum = 0
                                 Exit Sub
@@ -1211,7 +1211,7 @@ Module TALDAVEX6MainF
                 End If
                 '设置红外口显示
                 Display_Output_Custom = True
-                ControllerType = 6000
+                ControllerType = TALDAVEX6DGNum
                 RealTimeData(109) = InData(1)
                 If Not ReadWriteData(ModAddr, &H3, &H69, 1, 0) Then
                     WorkNum = 0
@@ -1337,7 +1337,7 @@ Module TALDAVEX6MainF
                     FrmMain.ToolStripLabel4.Text = IIf(InitValue(1) = 1, "Current Module:", "当前模块：")
                     FrmMain.ToolStripLabel4.Visible = True
                     OpenFileNowFlag = True
-                    If ControllerType = 6000 Then
+                    If ControllerType = TALDAVEX6DGNum Then
                         FrmMain.ToolStripTextBox4.Text = IIf(InitValue(1) = 1, "TALDAVEX6Module", "TALDAVEX6模块")
 
                         FrmMain.TALDAVEX6DGMenuItem.Checked = True
