@@ -124,25 +124,6 @@ Partial Public Class Frm_Display_Data
                 Label8.Text = Get_Output_String(548, 0, False)
                 LedDisplayN_Green_L(Button15, BitData(39), 14)
 
-                Button16.Visible = False
-                Button17.Visible = False
-                Button18.Visible = False
-                Button19.Visible = False
-                Button20.Visible = False
-                Button21.Visible = False
-                Button22.Visible = False
-                Button23.Visible = False
-                Button24.Visible = False
-                Button25.Visible = False
-                Button26.Visible = False
-                Button27.Visible = False
-                Button28.Visible = False
-                Button29.Visible = False
-                Button30.Visible = False
-                Button31.Visible = False
-                Button32.Visible = False
-                Button33.Visible = False
-
             ElseIf RealTimeData(109) >= 50 Then
                 Label42.Text = Get_Output_String(492, 0, False)
                 LedDisplayN_Green_L(Button1, BitData(39), 0)
@@ -172,28 +153,27 @@ Partial Public Class Frm_Display_Data
                 Label8.Text = Get_Output_String(536, 0, False)
                 LedDisplayN_Green_L(Button15, BitData(39), 11)
 
-                ' Each pair of buttons is shown only when ModConfig at its output's label index
-                ' holds &H50. Below 50 these buttons are hidden.
-                Button16.Visible = (ModConfig(492) = &H50)
-                Button17.Visible = (ModConfig(492) = &H50)
-                Button18.Visible = (ModConfig(496) = &H50)
-                Button19.Visible = (ModConfig(496) = &H50)
-                Button20.Visible = (ModConfig(500) = &H50)
-                Button21.Visible = (ModConfig(500) = &H50)
-                Button22.Visible = (ModConfig(540) = &H50)
-                Button23.Visible = (ModConfig(540) = &H50)
-                Button24.Visible = (ModConfig(544) = &H50)
-                Button25.Visible = (ModConfig(544) = &H50)
-                Button26.Visible = (ModConfig(548) = &H50)
-                Button27.Visible = (ModConfig(548) = &H50)
-                Button28.Visible = (ModConfig(512) = &H50)
-                Button29.Visible = (ModConfig(512) = &H50)
-                Button30.Visible = (ModConfig(516) = &H50)
-                Button31.Visible = (ModConfig(516) = &H50)
-                Button32.Visible = (ModConfig(536) = &H50)
-                Button33.Visible = (ModConfig(536) = &H50)
-
             End If
+            ' From 50 up, each pair of buttons is shown only when ModConfig at its output's label
+            ' index holds &H50. Below 50 they are hidden.
+            Button16.Visible = RealTimeData(109) >= 50 And ModConfig(492) = &H50
+            Button17.Visible = RealTimeData(109) >= 50 And ModConfig(492) = &H50
+            Button18.Visible = RealTimeData(109) >= 50 And ModConfig(496) = &H50
+            Button19.Visible = RealTimeData(109) >= 50 And ModConfig(496) = &H50
+            Button20.Visible = RealTimeData(109) >= 50 And ModConfig(500) = &H50
+            Button21.Visible = RealTimeData(109) >= 50 And ModConfig(500) = &H50
+            Button22.Visible = RealTimeData(109) >= 50 And ModConfig(540) = &H50
+            Button23.Visible = RealTimeData(109) >= 50 And ModConfig(540) = &H50
+            Button24.Visible = RealTimeData(109) >= 50 And ModConfig(544) = &H50
+            Button25.Visible = RealTimeData(109) >= 50 And ModConfig(544) = &H50
+            Button26.Visible = RealTimeData(109) >= 50 And ModConfig(548) = &H50
+            Button27.Visible = RealTimeData(109) >= 50 And ModConfig(548) = &H50
+            Button28.Visible = RealTimeData(109) >= 50 And ModConfig(512) = &H50
+            Button29.Visible = RealTimeData(109) >= 50 And ModConfig(512) = &H50
+            Button30.Visible = RealTimeData(109) >= 50 And ModConfig(516) = &H50
+            Button31.Visible = RealTimeData(109) >= 50 And ModConfig(516) = &H50
+            Button32.Visible = RealTimeData(109) >= 50 And ModConfig(536) = &H50
+            Button33.Visible = RealTimeData(109) >= 50 And ModConfig(536) = &H50
 
             ' The 67 threshold lies inside the 50-and-up range, so these groups only ever appear
             ' together with the second output layout.
