@@ -58,6 +58,9 @@ Public Class Frm_Variable
                     Case Variable_Type.配置量
                         ComboBox1.Text = CStr(.VarXParameterAddress)
                         LastSelect.VarXParameterAddress = Val(ComboBox1.Text)
+                    Case Variable_Type.通信量
+                        ComboBox1.SelectedIndex = .VarXCommRTIndex
+                        LastSelect.VarXCommRTIndex = ComboBox1.SelectedIndex
                 End Select
                 ComboBox4.SelectedIndex = .VarYType
                 Select Case .VarYType
@@ -73,6 +76,9 @@ Public Class Frm_Variable
                     Case Variable_Type.配置量
                         ComboBox5.Text = CStr(.VarYParameterAddress)
                         LastSelect.VarYParameterAddress = Val(ComboBox5.Text)
+                    Case Variable_Type.通信量
+                        ComboBox5.SelectedIndex = .VarYCommRTIndex
+                        LastSelect.VarYCommRTIndex = ComboBox5.SelectedIndex
                 End Select
                 ComboBox3.SelectedIndex = .VarOperate
             End With
@@ -194,6 +200,9 @@ Public Class Frm_Variable
                     X_Prex = "P"
                     .VarXType = Variable_Type.配置量
                     .VarXParameterAddress = Val(ComboBox1.Text)
+                Case Variable_Type.通信量
+                    .VarXType = Variable_Type.通信量
+                    .VarXCommRTIndex = ComboBox1.SelectedIndex
             End Select
             Select Case ComboBox4.SelectedIndex
                 Case Variable_Type.变量
@@ -209,6 +218,9 @@ Public Class Frm_Variable
                     Y_Prex = "P"
                     .VarYType = Variable_Type.配置量
                     .VarYParameterAddress = Val(ComboBox5.Text)
+                Case Variable_Type.通信量
+                    .VarYType = Variable_Type.通信量
+                    .VarYCommRTIndex = ComboBox5.SelectedIndex
             End Select
             ' Inside the With block, .Label2 is the label of CurrentVar, not this form's Label2.
             ' Comparison operators are written as a call with both operands. 非 takes only X. 同或

@@ -18,18 +18,20 @@ Public Class PLC_Variable
     Public Property VarXConstValue As UInt32
     Public Property VarXMeasureIndex As UInt16
     Public Property VarXParameterAddress As UInt16
+    Public Property VarXCommRTIndex As UInt16
     Public Property VarYType As Variable_Type
     Public Property VarYVarIndex As Byte
     Public Property VarYConstValue As UInt32
     Public Property VarYMeasureIndex As UInt16
     Public Property VarYParameterAddress As UInt16
+    Public Property VarYCommRTIndex As UInt16
 
     ''' <summary>Puts the item into row r of PLC_Logic_Data.</summary>
     Public Sub ToRow(ByVal r As Integer)
         Dim b(15) As Byte
         b(0) = VarIndex : b(1) = VarOperate : b(2) = VarXType : b(3) = VarYType
-        BitConverter.GetBytes(Value(VarXType, VarXVarIndex, VarXConstValue, VarXMeasureIndex, VarXParameterAddress)).CopyTo(b, 4)
-        BitConverter.GetBytes(Value(VarYType, VarYVarIndex, VarYConstValue, VarYMeasureIndex, VarYParameterAddress)).CopyTo(b, 8)
+        BitConverter.GetBytes(Value(VarXType, VarXVarIndex, VarXConstValue, VarXMeasureIndex, VarXParameterAddress, VarXCommRTIndex)).CopyTo(b, 4)
+        BitConverter.GetBytes(Value(VarYType, VarYVarIndex, VarYConstValue, VarYMeasureIndex, VarYParameterAddress, VarYCommRTIndex)).CopyTo(b, 8)
         For c As Integer = 0 To 15
             PLC_Logic_Data(r, c) = b(c)
         Next
@@ -42,8 +44,8 @@ Public Class PLC_Variable
             b(c) = PLC_Logic_Data(r, c)
         Next
         VarIndex = b(0) : VarName = "X" & (b(0) + 1) : VarOperate = b(1) : VarXType = b(2) : VarYType = b(3)
-        Dim x As String = SetValue(VarXType, BitConverter.ToUInt32(b, 4), VarXVarIndex, VarXConstValue, VarXMeasureIndex, VarXParameterAddress)
-        Dim y As String = SetValue(VarYType, BitConverter.ToUInt32(b, 8), VarYVarIndex, VarYConstValue, VarYMeasureIndex, VarYParameterAddress)
+        Dim x As String = SetValue(VarXType, BitConverter.ToUInt32(b, 4), VarXVarIndex, VarXConstValue, VarXMeasureIndex, VarXParameterAddress, VarXCommRTIndex)
+        Dim y As String = SetValue(VarYType, BitConverter.ToUInt32(b, 8), VarYVarIndex, VarYConstValue, VarYMeasureIndex, VarYParameterAddress, VarYCommRTIndex)
         Dim op As String = Str_Variable_Operator_C(VarOperate)
         Select Case VarOperate
             Case Variable_Operator.大于, Variable_Operator.小于, Variable_Operator.等于
@@ -58,18 +60,19 @@ Public Class PLC_Variable
     End Sub
 
     ''' <summary>The operand's field of type t.</summary>
-    Private Shared Function Value(ByVal t As Variable_Type, ByVal var As Byte, ByVal c As UInt32, ByVal m As UInt16, ByVal p As UInt16) As UInt32
+    Private Shared Function Value(ByVal t As Variable_Type, ByVal var As Byte, ByVal c As UInt32, ByVal m As UInt16, ByVal p As UInt16, ByVal r As UInt16) As UInt32
         Select Case t
             Case Variable_Type.变量 : Return var
             Case Variable_Type.常量 : Return c
             Case Variable_Type.测量量 : Return m
             Case Variable_Type.配置量 : Return p
+            Case Variable_Type.通信量 : Return r
         End Select
         Return 0
     End Function
 
     ''' <summary>Sets the operand's field of type t to v and returns its text as Frm_Variable's box shows it.</summary>
-    Private Shared Function SetValue(ByVal t As Variable_Type, ByVal v As UInt32, ByRef var As Byte, ByRef c As UInt32, ByRef m As UInt16, ByRef p As UInt16) As String
+    Private Shared Function SetValue(ByVal t As Variable_Type, ByVal v As UInt32, ByRef var As Byte, ByRef c As UInt32, ByRef m As UInt16, ByRef p As UInt16, ByRef r As UInt16) As String
         Select Case t
             Case Variable_Type.变量 : var = v : Return "X" & (v + 1)
             Case Variable_Type.常量 : c = v
@@ -79,6 +82,7 @@ Public Class PLC_Variable
                 If InitValue(1) = 3 Then Return Str_Instrument_TW(v)
                 Return Str_Instrument_E(v)
             Case Variable_Type.配置量 : p = v : Return "P" & v
+            Case Variable_Type.通信量 : r = v : Return Str_CommRT(v)
         End Select
         Return CStr(v)
     End Function

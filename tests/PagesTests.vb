@@ -32,6 +32,17 @@ Public Class PagesTests
         Next
     End Sub
 
+    ''' <summary>Closes the next message box the code under test shows.</summary>
+    Friend Shared Sub CloseModalBoxes()
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   If d.Modal Then t.Stop() : d.Close() : Exit For
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
     <Fact>
     Public Sub ReadAlarmlog_ShowsTheRecordsNewestFirst()
         PutAlarmLog()
@@ -51,13 +62,7 @@ Public Class PagesTests
         Assert.True(ReadWriteData(ModAddr, 6, &HA000, 0, 0))
         Page.Show()
         Page.Button1.PerformClick()
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms
-                                   If d.Modal Then t.Stop() : d.Close() : Exit For
-                               Next
-                           End Sub
-        t.Start()
+        CloseModalBoxes()
         IXVAVIK_Main()
         Assert.Equal(0, Page.DataGridView1.Rows.Count)
     End Sub
@@ -69,13 +74,7 @@ Public Class PagesTests
         OperatePower = 1
         Page.Show()
         Page.Button2.PerformClick()
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms
-                                   If d.Modal Then t.Stop() : d.Close() : Exit For
-                               Next
-                           End Sub
-        t.Start()
+        CloseModalBoxes()
         IXVAVIK_Main()
         Assert.Equal(0, Page.DataGridView1.Rows.Count)
         Assert.True(ReadWriteData(ModAddr, 3, &HA000, 2, 0))
@@ -115,5 +114,21 @@ Public Class PagesTests
         Assert.Equal(2, page.FlowLayoutPanel1.Controls.Count)
         Assert.Equal("X3 = >(250,P100)", CType(page.FlowLayoutPanel1.Controls(0), PLC_Variable).Label2.Text)
         page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VariableDialogOK_KeepsACommunicationOperand()
+        Dim item As New PLC_Variable
+        PLC_Variable.CurrentVar = item
+        Using f As New Frm_Variable
+            f.Show()
+            f.ComboBox4.SelectedIndex = Variable_Type.通信量
+            f.ComboBox5.SelectedIndex = 0
+            f.Btn_OK.PerformClick()
+        End Using
+        PLC_Variable.CurrentVar = Nothing
+        Assert.Equal(Variable_Type.通信量, item.VarYType)
+        item.ToRow(0)
+        Assert.Equal(CByte(Variable_Type.通信量), PLC_Logic_Data(0, 3))
     End Sub
 End Class
