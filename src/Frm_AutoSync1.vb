@@ -21,6 +21,8 @@ Public Class Frm_AutoSync1
     ''' ReadValue and WriteValue index from it, so it must be set before either of them runs.
     ''' </summary>
     Dim Start_Add As Integer
+    ''' <summary>True once a ReadValue has loaded every control; WriteValue stores nothing before that.</summary>
+    Dim Display_Over As Boolean = False
     ''' <summary>
     ''' Closing the form stores its current state, so edits reach the table even without an
     ''' EnabledChanged pass.
@@ -258,17 +260,20 @@ Public Class Frm_AutoSync1
                 Me.EditConfig_7.CValue = Common.Cint16(Define.IndataConfig(1088))
                 Me.EditConfig_8.CValue = Common.Cint16(Define.IndataConfig(1089))
             End If
+            Display_Over = True
         Catch ex As Exception
-
+            Display_Over = False
         End Try
     End Sub
 
     ''' <summary>
     ''' Stores the controls into the table. The level flags are stored first, then the selections,
     ''' then the ranges. An exception partway through leaves the earlier slots updated and the later
-    ''' ones untouched.
+    ''' ones untouched. After a failed ReadValue nothing is stored, so controls it left unset do
+    ''' not overwrite the table.
     ''' </summary>
     Private Sub WriteValue()
+        If Not Display_Over Then Return
         Try
             ' Both conditions are required. Checking the menu item after the last ReadValue does
             ' not, by itself, write the level flags.

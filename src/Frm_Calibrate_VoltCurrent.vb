@@ -41,7 +41,7 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             JZAddrBuf(1) = &H901D
             JZAddrBuf(2) = &H901E
             Dim i As Byte
-            For i = 0 To 0
+            For i = 0 To 2
                 ' Factors outside 800 to 1400 are refused, and the pending flag is cleared so the
                 ' next attempt is not blocked.
                 If JZDataBuf(i) < 800 Or JZDataBuf(i) > 1400 Then

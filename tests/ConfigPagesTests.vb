@@ -17,6 +17,15 @@ Public Class ConfigPagesTests
         Return f.Controls.Find(name, True)(0)
     End Function
 
+    ''' <summary>Lets the page's own timer run until c shows text (or 5 s pass).</summary>
+    Private Shared Sub WaitForText(ByVal c As Control, ByVal text As String)
+        Dim limit As Date = Date.Now.AddSeconds(5)
+        Do While c.Text <> text And Date.Now < limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     <Fact>
     Public Sub ModulePage_ShowsAndStoresItsSettings()
         ResetData()
@@ -147,11 +156,7 @@ Public Class ConfigPagesTests
         JZSJData(5) = 200
         Using f As New Frm_Calibrate_VoltCurrent
             f.Show()
-            Dim limit As Date = Date.Now.AddSeconds(5)
-            Do While Find(f, "Label12").Text <> "200" And Date.Now < limit
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop
+            WaitForText(Find(f, "Label12"), "200")
             Assert.Equal("200", Find(f, "Label12").Text)
             CType(Find(f, "NumericUpDown6"), NumericUpDown).Value = 220
             CType(Find(f, "Button6"), Button).PerformClick()
@@ -161,6 +166,43 @@ Public Class ConfigPagesTests
         End Using
         ComCmd.WriteJZData = 0
         WorkNum = 0
+    End Sub
+
+    ''' <summary>The battery group's Set All refuses the whole group when any of its three factors is out of range.</summary>
+    <Fact>
+    Public Sub CalibratePage_BatteryGroupRefusesAnOutOfRangeFactor()
+        ResetData()
+        ComCmd.WriteJZData = 0
+        JZSJData(28) = 250 : JZSJData(29) = 100 : JZSJData(30) = 100
+        Using f As New Frm_Calibrate_VoltCurrent
+            f.Show()
+            WaitForText(Find(f, "Label57"), "25.0")
+            CType(Find(f, "NumericUpDown29"), NumericUpDown).Value = 25  ' factor 1000
+            CType(Find(f, "NumericUpDown30"), NumericUpDown).Value = 10  ' factor 10000
+            CType(Find(f, "NumericUpDown31"), NumericUpDown).Value = 1   ' factor 1000
+            PagesTests.CloseModalBoxes()
+            CType(Find(f, "Btn_SetAll_5"), Button).PerformClick()
+        End Using
+        Assert.Equal(0UI, ComCmd.WriteJZData)
+        ComCmd.WriteJZData = 0
+        WorkNum = 0
+    End Sub
+
+    ''' <summary>A stored list index the page cannot show leaves the table as it was when the page closes.</summary>
+    <Fact>
+    Public Sub AutoSyncPage_LeavesTheTableAloneWhenAStoredIndexCannotBeShown()
+        ResetData()
+        RealTimeData(109) = 50
+        IndataConfig(551 + 6) = 7   ' GOV output: the list has 3 items
+        Dim permissions = Global.IXVAVIK.My.MyProject.Forms.FrmMain.操作权限ToolStripMenuItem
+        permissions.Checked = True
+        Using f As New Frm_AutoSync1
+            f.Show()
+            f.Close()
+        End Using
+        permissions.Checked = False
+        Assert.False(readLevel(1435, 88, 13))
+        Assert.Equal(7US, IndataConfig(551 + 6))
     End Sub
 
     ''' <summary>
