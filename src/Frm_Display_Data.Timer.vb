@@ -276,6 +276,8 @@ Partial Public Class Frm_Display_Data
         ' control is reached only through sender.
         Dim Button1 As Button
         Button1 = CType(sender, Button)
+        ' From 50 up Button6 to Button9 show bits 7 to 10, two above their place below 50.
+        Dim Shift As Integer = If(RealTimeData(109) >= 50, 2, 0)
         ' Dispatch is by control Name, so renaming a button in the designer drops it from this
         ' Select without any error.
         Select Case Button1.Name
@@ -289,8 +291,8 @@ Partial Public Class Frm_Display_Data
                     RemoteContorlFlag = 1
                 End If
 
-                ' Command codes rise by one per button: Button1 is &H15 on bit 0, through Button9
-                ' as &H1D on bit 8.
+                ' The command code is &H15 plus the bit shown: Button1 is &H15 on bit 0, through
+                ' Button9 as &H1D on bit 8, or &H1F on bit 10 from 50 up.
                 ComCmd.RemoteControl = &H15
             Case "Button2"
 
@@ -330,39 +332,39 @@ Partial Public Class Frm_Display_Data
                 ComCmd.RemoteControl = &H19
 
             Case "Button6"
-                If BitDataN(BitData(39), 5) Then
+                If BitDataN(BitData(39), 5 + Shift) Then
                     RemoteContorlFlag = 0
                 Else
                     RemoteContorlFlag = 1
                 End If
 
-                ComCmd.RemoteControl = &H1A
+                ComCmd.RemoteControl = &H1A + Shift
 
             Case "Button7"
-                If BitDataN(BitData(39), 6) Then
+                If BitDataN(BitData(39), 6 + Shift) Then
                     RemoteContorlFlag = 0
                 Else
                     RemoteContorlFlag = 1
                 End If
 
-                ComCmd.RemoteControl = &H1B
+                ComCmd.RemoteControl = &H1B + Shift
             Case "Button8"
-                If BitDataN(BitData(39), 7) Then
+                If BitDataN(BitData(39), 7 + Shift) Then
                     RemoteContorlFlag = 0
                 Else
                     RemoteContorlFlag = 1
                 End If
 
-                ComCmd.RemoteControl = &H1C
+                ComCmd.RemoteControl = &H1C + Shift
 
             Case "Button9"
-                If BitDataN(BitData(39), 8) Then
+                If BitDataN(BitData(39), 8 + Shift) Then
                     RemoteContorlFlag = 0
                 Else
                     RemoteContorlFlag = 1
                 End If
 
-                ComCmd.RemoteControl = &H1D
+                ComCmd.RemoteControl = &H1D + Shift
         End Select
 
         ' This runs for every sender, including a name not listed above, in which case the flag

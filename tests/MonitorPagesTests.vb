@@ -86,6 +86,11 @@ Public Class MonitorPagesTests
             BitData(39) = 1 << 2
             CType(Find(f, "Button3"), Button).PerformClick()
             Assert.Equal(CByte(0), RemoteContorlFlag)
+
+            ' From 50 up Button6 shows bit 7, and its click switches that output.
+            BitData(39) = 1 << 7
+            CType(Find(f, "Button6"), Button).PerformClick()
+            Assert.Equal({CByte(&H1C), CByte(0)}, {ComCmd.RemoteControl, RemoteContorlFlag})
         End Using
         ComCmd.RemoteControl = 0
         RemoteContorlFlag = 1
