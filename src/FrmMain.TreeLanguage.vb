@@ -616,11 +616,10 @@ Partial Public Class FrmMain
                         MsgBox("Doesn't upload this type of module's test soft," & vbCrLf & "and please inform vendors to add!")
                     End If
                 Else
-                    ' This compares text character by character, not numbers: "1203" < "1204" is
-                    ' True. The reply's first character is dropped, so a reply of "V1204" compares
-                    ' as "1204". A one-character reply compares as empty text and counts as up to
-                    ' date.
-                    If CurVer < ServerUrl.Substring(1, Len(ServerUrl) - 1) Then
+                    ' Both versions compare as numbers, so "990" is older and "10000" newer than
+                    ' "1320". The reply's first character is dropped, so a reply of "V1204" compares
+                    ' as 1204. A one-character reply compares as 0 and counts as up to date.
+                    If Val(CurVer) < Val(ServerUrl.Substring(1, Len(ServerUrl) - 1)) Then
                         If InitValue(1) = 0 Then
                             Result = MsgBox("当前版本:V" & CurVer & vbCrLf & "最新版本:" & ServerUrl & vbCrLf & "您确定要更新吗?", MsgBoxStyle.OkCancel)
                         ElseIf InitValue(1) = 1 Then
