@@ -17,15 +17,6 @@ Public Class ConfigPagesTests
         Return f.Controls.Find(name, True)(0)
     End Function
 
-    ''' <summary>Lets the page's own timer run until c shows text (or 5 s pass).</summary>
-    Private Shared Sub WaitForText(ByVal c As Control, ByVal text As String)
-        Dim limit As Date = Date.Now.AddSeconds(5)
-        Do While c.Text <> text And Date.Now < limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub ModulePage_ShowsAndStoresItsSettings()
         ResetData()
@@ -156,7 +147,7 @@ Public Class ConfigPagesTests
         JZSJData(5) = 200
         Using f As New Frm_Calibrate_VoltCurrent
             f.Show()
-            WaitForText(Find(f, "Label12"), "200")
+            MonitorPagesTests.TickUntil(Function() Find(f, "Label12").Text = "200")
             Assert.Equal("200", Find(f, "Label12").Text)
             CType(Find(f, "NumericUpDown6"), NumericUpDown).Value = 220
             CType(Find(f, "Button6"), Button).PerformClick()
@@ -176,7 +167,7 @@ Public Class ConfigPagesTests
         JZSJData(28) = 250 : JZSJData(29) = 100 : JZSJData(30) = 100
         Using f As New Frm_Calibrate_VoltCurrent
             f.Show()
-            WaitForText(Find(f, "Label57"), "25.0")
+            MonitorPagesTests.TickUntil(Function() Find(f, "Label57").Text = "25.0")
             CType(Find(f, "NumericUpDown29"), NumericUpDown).Value = 25  ' factor 1000
             CType(Find(f, "NumericUpDown30"), NumericUpDown).Value = 10  ' factor 10000
             CType(Find(f, "NumericUpDown31"), NumericUpDown).Value = 1   ' factor 1000

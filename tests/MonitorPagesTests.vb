@@ -15,7 +15,7 @@ Public Class MonitorPagesTests
     End Function
 
     ''' <summary>Lets the page's own display timer run until cond holds (or 5 s pass).</summary>
-    Private Shared Function TickUntil(ByVal cond As Func(Of Boolean)) As Boolean
+    Friend Shared Function TickUntil(ByVal cond As Func(Of Boolean)) As Boolean
         Dim limit As Date = Date.Now.AddSeconds(5)
         Do
             Application.DoEvents()
